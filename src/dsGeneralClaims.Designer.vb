@@ -323,6 +323,15 @@ Partial Public Class dsGeneralClaims
         xs.Add(dsSchema)
         Return type
     End Function
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub tblGenClaimErrRowChangeEventHandler(ByVal sender As Object, ByVal e As tblGenClaimErrRowChangeEvent)
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub tblGenClaimDetailRowChangeEventHandler(ByVal sender As Object, ByVal e As tblGenClaimDetailRowChangeEvent)
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub tblGenClaimHeaderRowChangeEventHandler(ByVal sender As Object, ByVal e As tblGenClaimHeaderRowChangeEvent)
     
     '''<summary>
     '''Represents the strongly named DataTable class.

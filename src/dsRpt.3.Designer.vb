@@ -11,6 +11,114 @@ Partial Public Class dsRpt
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableGenStats_SavingsRepData = CType(Me.Table,GenStats_SavingsRepDataDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property tSchemeName() As String
+            Get
+                Return CType(Me(Me.tableGenStats_SavingsRepData.tSchemeNameColumn),String)
+            End Get
+            Set
+                Me(Me.tableGenStats_SavingsRepData.tSchemeNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property tOtionName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableGenStats_SavingsRepData.tOtionNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'tOtionName' in table 'GenStats_SavingsRepData' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableGenStats_SavingsRepData.tOtionNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ClaimYear() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableGenStats_SavingsRepData.ClaimYearColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ClaimYear' in table 'GenStats_SavingsRepData' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableGenStats_SavingsRepData.ClaimYearColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Quarter() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableGenStats_SavingsRepData.QuarterColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Quarter' in table 'GenStats_SavingsRepData' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableGenStats_SavingsRepData.QuarterColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property clmd_Total() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableGenStats_SavingsRepData.clmd_TotalColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'clmd_Total' in table 'GenStats_SavingsRepData' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableGenStats_SavingsRepData.clmd_TotalColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property clmd_MemberTotal() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableGenStats_SavingsRepData.clmd_MemberTotalColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'clmd_MemberTotal' in table 'GenStats_SavingsRepData' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableGenStats_SavingsRepData.clmd_MemberTotalColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property clmd_BenefitTotal() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableGenStats_SavingsRepData.clmd_BenefitTotalColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'clmd_BenefitTotal' in table 'GenStats_SavingsRepData' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableGenStats_SavingsRepData.clmd_BenefitTotalColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NumberOFclaims() As Integer
             Get
                 Try 
@@ -561,6 +669,36 @@ Partial Public Class dsRpt
             End Get
             Set
                 Me(Me.tablestats_SavingsRepData.AveClaimValColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property BeneficieryAmt() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablestats_SavingsRepData.BeneficieryAmtColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BeneficieryAmt' in table 'stats_SavingsRepData' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablestats_SavingsRepData.BeneficieryAmtColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property nLineAmt_Savings() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablestats_SavingsRepData.nLineAmt_SavingsColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'nLineAmt_Savings' in table 'stats_SavingsRepData' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablestats_SavingsRepData.nLineAmt_SavingsColumn) = value
             End Set
         End Property
         

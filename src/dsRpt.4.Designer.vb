@@ -11,6 +11,103 @@ Partial Public Class dsRpt
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableGetMainTop10ByDependant = CType(Me.Table,GetMainTop10ByDependantDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property tSchemeName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableGetMainTop10ByDependant.tSchemeNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'tSchemeName' in table 'GetMainTop10ByDependant' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableGetMainTop10ByDependant.tSchemeNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property PracticeNo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableGetMainTop10ByDependant.PracticeNoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PracticeNo' in table 'GetMainTop10ByDependant' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableGetMainTop10ByDependant.PracticeNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property PracticeName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableGetMainTop10ByDependant.PracticeNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PracticeName' in table 'GetMainTop10ByDependant' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableGetMainTop10ByDependant.PracticeNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NoOfDependants() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableGetMainTop10ByDependant.NoOfDependantsColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NoOfDependants' in table 'GetMainTop10ByDependant' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableGetMainTop10ByDependant.NoOfDependantsColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property PracticeTitle() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableGetMainTop10ByDependant.PracticeTitleColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PracticeTitle' in table 'GetMainTop10ByDependant' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableGetMainTop10ByDependant.PracticeTitleColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Suburb() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableGetMainTop10ByDependant.SuburbColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Suburb' in table 'GetMainTop10ByDependant' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableGetMainTop10ByDependant.SuburbColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SettSchemeNameNull()
             Me(Me.tableGetMainTop10ByDependant.tSchemeNameColumn) = Global.System.Convert.DBNull
         End Sub

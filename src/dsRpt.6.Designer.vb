@@ -11,6 +11,84 @@ Partial Public Class dsRpt
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablelstHCPAddress = CType(Me.Table,lstHCPAddressDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property FirstLetter() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablelstHCPAddress.FirstLetterColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FirstLetter' in table 'lstHCPAddress' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablelstHCPAddress.FirstLetterColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property nGrpPracNo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablelstHCPAddress.nGrpPracNoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'nGrpPracNo' in table 'lstHCPAddress' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablelstHCPAddress.nGrpPracNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property nPracNo() As String
+            Get
+                Return CType(Me(Me.tablelstHCPAddress.nPracNoColumn),String)
+            End Get
+            Set
+                Me(Me.tablelstHCPAddress.nPracNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property nPartnerNo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablelstHCPAddress.nPartnerNoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'nPartnerNo' in table 'lstHCPAddress' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablelstHCPAddress.nPartnerNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property nSAMDONo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablelstHCPAddress.nSAMDONoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'nSAMDONo' in table 'lstHCPAddress' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablelstHCPAddress.nSAMDONoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NameOfPractice() As String
             Get
                 Try 

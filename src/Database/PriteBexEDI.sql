@@ -1,0 +1,48 @@
+CREATE TABLE dbo.lstErrorsHeader (
+    id bigint NOT NULL PRIMARY KEY,
+    txtFileName nvarchar(50),
+    txtBatchNo nvarchar(50),
+    txtClaimNo nvarchar(50),
+    txtStatus nvarchar(10),
+    txtErrCode nvarchar(3),
+    Interchange_Sender nvarchar(50),
+    DTM_ServiceDate datetime,
+    NAD_MedicalPlanNo nvarchar(17),
+    NAD_MemberIn nvarchar(35),
+    NAD_MemberSurname nvarchar(35),
+    NAD_MedPlanNo nvarchar(17),
+    NAD_MemberNo nvarchar(17),
+    NAD_MemberSchemeNo nvarchar(17),
+    NAD_SupplierNo nvarchar(17),
+    RFF_AccountNo nvarchar(35),
+    txtErrDesc nvarchar(50),
+    Msg_Date datetime
+)
+GO
+CREATE TABLE dbo.lstErrorDetails (
+    id bigint NOT NULL PRIMARY KEY,
+    FK_EDIClaimInputID bigint NOT NULL,
+    txtBatchNo nvarchar(50),
+    txtClaimNo nvarchar(50),
+    DTM_ServiceDate datetime,
+    txtErrCode nvarchar(3),
+    nLineNo smallint,
+    tTariffCode nvarchar(35),
+    tModifierCode nvarchar(35),
+    dAmtClaimed decimal(18,2),
+    dAmtDueScheme decimal(18,2),
+    dGrossPrice decimal(18,2),
+    dNetPrice decimal(18,2),
+    RFF_DependantNo nvarchar(35),
+    RFF_PatSurname nvarchar(35),
+    RFF_PatIn nvarchar(35),
+    RFF_BirthDate nvarchar(35),
+    RFF_AccountNo nvarchar(35),
+    txtErrDesc nvarchar(50),
+    RFF_PatName nvarchar(35),
+    NAD_MemberNo nvarchar(17),
+    NAD_SupplierNo nvarchar(17),
+    RFF_ToothNo nvarchar(35),
+    RFF_ICDCode nvarchar(35)
+)
+GO
