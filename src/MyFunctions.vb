@@ -136,12 +136,10 @@ Public Class MyFunctions
         End With
         ' ******************************************************************
         'Headers
-        xRow = 1
+        xRow = 2
         ' The column count comes from the first row, so a table with no rows throws here.
         For x = 0 To (xTable.Rows(0).ItemArray.Length - 1)
-            xRow = xRow + 1
             oSheet.Cells(xRow + 1, x + 1) = xTable.Columns(x).ColumnName
-            xRow = xRow + 1
         Next
         'Detail
         xRow = 4
