@@ -97,7 +97,7 @@ Public Class frmPeerReview
 
         Else
             If TreatingPractice = "GroupPractice" Then
-                Me.LstPR_AlDataTableAdapter1.FillByGrpTreatDate(Me.DsRpt1.lstPR_AlData, GroupPractice, TextBox1.Text, DateTimePicker1.Value, DateTimePicker2.Value)
+                Me.LstPR_AlDataTableAdapter1.FillByGrpTreatDate(Me.DsRpt1.lstPR_AlData, TextBox1.Text, GroupPractice, DateTimePicker1.Value, DateTimePicker2.Value)
                 Me.TextBox2.Text = Me.DsRpt1.lstPR_AlData.Rows.Count
                 Me.LstPR_AllErrorsTableAdapter1.FillByGPracDate(Me.DsRpt1.lstPR_AllErrors, DateTimePicker1.Value, DateTimePicker2.Value, GroupPractice)
                 Me.LstPR_Tariff_0TableAdapter1.FillByGPracDate(Me.DsRpt1.lstPR_Tariff_0, DateTimePicker1.Value, DateTimePicker2.Value, GroupPractice)
