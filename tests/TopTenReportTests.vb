@@ -10,16 +10,14 @@ Public Class TopTenReportTests
     Private Const Rpt As String = "db_priteBex_Prod"
 
     ''' <summary>
-    ''' The same claims in the managed (kind "") or shadowed (kind "Gen") tables, and in the
-    ''' matching highest-claims table. In March 2023 scheme 12 "Alpha Health" has P1 (member M1,
+    ''' The same claims in the managed (kind "") or shadowed (kind "Gen") tables. In March 2023 scheme 12 "Alpha Health" has P1 (member M1,
     ''' dependants 1 and 2, 100.00 + 200.00 all rejected) and P2 (member M2, 650.50 + 150.25
     ''' rejected); scheme 10 "Beta Care" has P3 (dependants 1-3, 9000.00, 4000.00 rejected).
     ''' P2's rejected 5000.00 of 28 Feb and P1's 70.00 of 1 Apr lie outside the period.
     ''' </summary>
     Private Shared Sub ClaimRows(kind As String)
         Dim header = "tbl" & kind & "ClaimHeader", detail = "tbl" & kind & "ClaimDetail", err = "tbl" & kind & "ClaimErr"
-        Dim highest = If(kind = "", "Stats_Top10HighestClaims", "GenStats_Top10HighestClaims")
-        Db.Clear(Rpt, "tblSchemeTable", "lstDistinctHCPPractice", "stats_ListClaimswithError", header, detail, err, highest)
+        Db.Clear(Rpt, "tblSchemeTable", "lstDistinctHCPPractice", "stats_ListClaimswithError", header, detail, err)
         Db.Exec(Rpt, "INSERT INTO tblSchemeTable (id, tSchemeCode, tSchemeName) VALUES (1, '12', 'Alpha Health'), (2, '10', 'Beta Care')")
         Db.Exec(Rpt, "INSERT INTO lstDistinctHCPPractice (nPracNo, [Practice Title], Suburb, PracType) VALUES ('P1', 'Dr One', 'Hatfield', 'GP'), ('P2', 'Dr Two', 'Arcadia', 'GP'), ('P3', 'Dr Three', 'Brooklyn', 'Dentist')")
         ' header id, scheme id, practice, member, day; lines: line id, header id, dependant, amount, rejected
@@ -36,10 +34,20 @@ Public Class TopTenReportTests
             Dim c = claims(CInt(l(1)) - 1)
             Db.Exec(Rpt, "INSERT INTO " & detail & " (id, FK_HeaderID, tDepNo, dServIn, tLineAmt) VALUES (@p0, @p1, @p2, @p3, @p4)", l(0), l(1), l(2), c(4), l(3))
             If CBool(l(4)) Then Db.Exec(Rpt, "INSERT INTO " & err & " (id, FK_ClaimHeaderID, FK_CLaimDetailID, tErrCode) VALUES (@p0, @p1, @p0, 'E1')", l(0), l(1))
-            ' The highest-claims view: one row per line with its claim's total.
-            Dim total = lines.Where(Function(x) x(1).Equals(l(1))).Sum(Function(x) CDec(x(3)))
-            Db.Exec(Rpt, "INSERT INTO " & highest & " (tClaimNo, tPracticeNo, ClaimedAmount, dServIn, tLineAmt" & If(kind = "", ", tSchemeCode", "") & ") VALUES (@p0, @p1, @p2, @p3, @p4" & If(kind = "", ", @p5", "") & ")",
-                    "C" & c(0), c(2), total, c(4), l(3), If(CInt(c(1)) = 1, "12", "10"))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' ClaimRows, the practices' addresses, and nine one-line claims X1-X9 of P1 in scheme 12 on
+    ''' 10 March 2023 of 10.00 to 90.00, so that more than ten claims fall in the period.
+    ''' </summary>
+    Private Shared Sub HighestClaimRows(kind As String)
+        ClaimRows(kind)
+        Db.Clear(Rpt, "lstHCPAddress")
+        Db.Exec(Rpt, "INSERT INTO lstHCPAddress (nPracNo, tTitle, tSurname) VALUES ('P1', 'Dr', 'One'), ('P2', 'Dr', 'Two'), ('P3', 'Prof', 'Three')")
+        For i = 1 To 9
+            Db.Exec(Rpt, "INSERT INTO tbl" & kind & "ClaimHeader (id, FK_SchemeID, tPracticeNo, tMemberNo, dServIn, tClaimNo) VALUES (@p0, 1, 'P1', 'M9', @p1, @p2)", 100 + i, New Date(2023, 3, 10), "X" & i)
+            Db.Exec(Rpt, "INSERT INTO tbl" & kind & "ClaimDetail (id, FK_HeaderID, tDepNo, dServIn, tLineAmt) VALUES (@p0, @p0, 1, @p1, @p2)", 100 + i, New Date(2023, 3, 10), 10D * i)
         Next
     End Sub
 
@@ -83,11 +91,12 @@ Public Class TopTenReportTests
     End Sub
 
     <Test>
-    Public Sub ManagedHighestClaimsListsTheSchemesClaimsWithTheirLines()
-        ClaimRows("")
-        Dim rows = ShowReport(MainWindow().ts10_HighestClaims, "Alpha Health", "dsRpt", "tClaimNo", "ClaimedAmount", "tLineAmt")
-        Assert.AreEqual({"C2 800.75", "C2 800.75", "C1 300.00", "C1 300.00"}, rows.Select(Function(r) r.Substring(0, 9)))
-        CollectionAssert.AreEquivalent({"C2 800.75 650.50", "C2 800.75 150.25", "C1 300.00 100.00", "C1 300.00 200.00"}, rows)
+    Public Sub ManagedHighestClaimsListsTheTenHighestClaimsOfTheSchemeWithTheirLines()
+        HighestClaimRows("")
+        Dim rows = ShowReport(MainWindow().ts10_HighestClaims, "Alpha Health", "dsRpt", "tClaimNo", "ClaimedAmount", "tLineAmt", "tSurname")
+        Assert.AreEqual({"C2", "C1", "X9", "X8", "X7", "X6", "X5", "X4", "X3", "X2"}, rows.Select(Function(r) r.Split(" "c)(0)).Distinct())
+        CollectionAssert.IsSupersetOf(rows, {"C2 800.75 650.50 Two", "C2 800.75 150.25 Two", "C1 300.00 100.00 One", "C1 300.00 200.00 One", "X2 20.00 20.00 One"})
+        Assert.AreEqual(12, rows.Count)
     End Sub
 
     <Test>
@@ -112,10 +121,11 @@ Public Class TopTenReportTests
     End Sub
 
     <Test>
-    Public Sub ShadowedHighestClaimsListsAllSchemesClaims()
-        ClaimRows("Gen")
-        Dim rows = ShowReport(MainWindow().tsGen_HighestClaimValue, Nothing, "dsRpt", "tClaimNo", "tPracticeNo", "ClaimedAmount")
-        Assert.AreEqual({"C4 P3 9000.00", "C4 P3 9000.00", "C4 P3 9000.00", "C2 P2 800.75", "C2 P2 800.75", "C1 P1 300.00", "C1 P1 300.00"}, rows)
+    Public Sub ShadowedHighestClaimsListsTheTenHighestClaimsOfAllSchemes()
+        HighestClaimRows("Gen")
+        Dim rows = ShowReport(MainWindow().tsGen_HighestClaimValue, Nothing, "dsRpt", "tClaimNo", "tPracticeNo", "ClaimedAmount", "tSurname")
+        Assert.AreEqual({"C4 P3 9000.00 Three", "C4 P3 9000.00 Three", "C4 P3 9000.00 Three", "C2 P2 800.75 Two", "C2 P2 800.75 Two", "C1 P1 300.00 One", "C1 P1 300.00 One",
+                         "X9 P1 90.00 One", "X8 P1 80.00 One", "X7 P1 70.00 One", "X6 P1 60.00 One", "X5 P1 50.00 One", "X4 P1 40.00 One", "X3 P1 30.00 One"}, rows)
     End Sub
 
     ''' <summary>The filter opens on 1 January of this year to now.</summary>

@@ -343,26 +343,6 @@ CREATE TABLE dbo.GenStats_Top10HighestClaims (
     tLineAmt decimal(18,2)
 )
 GO
-CREATE TABLE dbo.Stats_Top10HighestClaims (
-    tBatchNo nvarchar(50),
-    tClaimNo nvarchar(50),
-    tMemberNo nvarchar(13),
-    tPracticeNo nvarchar(13),
-    tTitle nvarchar(50),
-    tInitials nvarchar(50),
-    tPracticeName nvarchar(100),
-    tSurname nvarchar(50),
-    fk_Values_Dicipline nvarchar(50),
-    ClaimedAmount decimal(18,2),
-    tDepNo smallint,
-    tDepName nvarchar(50),
-    dServIn datetime,
-    tTariffCode nvarchar(8),
-    nUnits decimal(18,2),
-    tLineAmt decimal(18,2),
-    tSchemeCode nvarchar(50)
-)
-GO
 CREATE TABLE dbo.lstHCPAddress (
     FirstLetter nvarchar(1),
     nGrpPracNo nvarchar(13),
@@ -534,4 +514,38 @@ FROM dbo.tblGenClaimHeader INNER JOIN
 WHERE (dbo.tblGenClaimHeader.dServIn >= CONVERT(DATETIME, @StartDate, 102)) AND (dbo.tblGenClaimHeader.dServIn <= CONVERT(DATETIME, @EndDate, 102))
 GROUP BY dbo.tblGenClaimHeader.tPracticeNo, dbo.lstDistinctHCPPractice.[Practice Title], dbo.tblSchemeTable.tSchemeName
 ORDER BY NoOfDependants DESC
+GO
+CREATE PROCEDURE dbo.GetTop10HighestClaims @StartDate datetime, @EndDate datetime, @tSchemeCode nvarchar(50) AS
+SELECT dbo.tblClaimHeader.tBatchNo, dbo.tblClaimHeader.tClaimNo, dbo.tblClaimHeader.tMemberNo, dbo.tblClaimHeader.tPracticeNo,
+       dbo.lstHCPAddress.tTitle, dbo.lstHCPAddress.tInitials, dbo.lstHCPAddress.tPracticeName, dbo.lstHCPAddress.tSurname, dbo.lstHCPAddress.fk_Values_Dicipline,
+       Top10.ClaimedAmount, dbo.tblClaimDetail.tDepNo, dbo.tblClaimDetail.tDepName, dbo.tblClaimDetail.dServIn, dbo.tblClaimDetail.tTariffCode,
+       dbo.tblClaimDetail.nUnits, dbo.tblClaimDetail.tLineAmt
+FROM (SELECT TOP 10 dbo.tblClaimHeader.id, SUM(dbo.tblClaimDetail.tLineAmt) AS ClaimedAmount
+      FROM dbo.tblClaimHeader INNER JOIN
+           dbo.tblClaimDetail ON dbo.tblClaimHeader.id = dbo.tblClaimDetail.FK_HeaderID INNER JOIN
+           dbo.tblSchemeTable ON dbo.tblClaimHeader.FK_SchemeID = dbo.tblSchemeTable.id
+      WHERE (dbo.tblClaimDetail.dServIn >= @StartDate) AND (dbo.tblClaimDetail.dServIn <= @EndDate) AND (dbo.tblSchemeTable.tSchemeCode = @tSchemeCode)
+      GROUP BY dbo.tblClaimHeader.id
+      ORDER BY ClaimedAmount DESC) AS Top10 INNER JOIN
+       dbo.tblClaimHeader ON Top10.id = dbo.tblClaimHeader.id INNER JOIN
+       dbo.tblClaimDetail ON dbo.tblClaimHeader.id = dbo.tblClaimDetail.FK_HeaderID LEFT OUTER JOIN
+       dbo.lstHCPAddress ON dbo.tblClaimHeader.tPracticeNo = dbo.lstHCPAddress.nPracNo
+WHERE (dbo.tblClaimDetail.dServIn >= @StartDate) AND (dbo.tblClaimDetail.dServIn <= @EndDate)
+ORDER BY Top10.ClaimedAmount DESC, dbo.tblClaimHeader.id, dbo.tblClaimDetail.nLineNo
+GO
+CREATE PROCEDURE dbo.GetGenTop10HighestClaims @StartDate datetime, @EndDate datetime AS
+SELECT dbo.tblGenClaimHeader.tBatchNo, dbo.tblGenClaimHeader.tClaimNo, dbo.tblGenClaimHeader.tMemberNo, dbo.tblGenClaimHeader.tPracticeNo,
+       dbo.lstHCPAddress.tTitle, dbo.lstHCPAddress.tInitials, dbo.lstHCPAddress.tPracticeName, dbo.lstHCPAddress.tSurname, dbo.lstHCPAddress.fk_Values_Dicipline,
+       Top10.ClaimedAmount, dbo.tblGenClaimDetail.tDepNo, dbo.tblGenClaimDetail.tDepName, dbo.tblGenClaimDetail.dServIn, dbo.tblGenClaimDetail.tTariffCode,
+       dbo.tblGenClaimDetail.nUnits, dbo.tblGenClaimDetail.tLineAmt
+FROM (SELECT TOP 10 dbo.tblGenClaimHeader.id, SUM(dbo.tblGenClaimDetail.tLineAmt) AS ClaimedAmount
+      FROM dbo.tblGenClaimHeader INNER JOIN
+           dbo.tblGenClaimDetail ON dbo.tblGenClaimHeader.id = dbo.tblGenClaimDetail.FK_HeaderID
+      WHERE (dbo.tblGenClaimHeader.dServIn >= CONVERT(DATETIME, @StartDate, 102)) AND (dbo.tblGenClaimHeader.dServIn <= CONVERT(DATETIME, @EndDate, 102))
+      GROUP BY dbo.tblGenClaimHeader.id
+      ORDER BY ClaimedAmount DESC) AS Top10 INNER JOIN
+       dbo.tblGenClaimHeader ON Top10.id = dbo.tblGenClaimHeader.id INNER JOIN
+       dbo.tblGenClaimDetail ON dbo.tblGenClaimHeader.id = dbo.tblGenClaimDetail.FK_HeaderID LEFT OUTER JOIN
+       dbo.lstHCPAddress ON dbo.tblGenClaimHeader.tPracticeNo = dbo.lstHCPAddress.nPracNo
+ORDER BY Top10.ClaimedAmount DESC, dbo.tblGenClaimHeader.id, dbo.tblGenClaimDetail.nLineNo
 GO
