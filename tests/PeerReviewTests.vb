@@ -55,11 +55,11 @@ Public Class PeerReviewTests
         AddLine(3, P, P, #6/30/2023#, Nothing)
         AddLine(4, P, P, #12/31/2022#, "E01")
         AddLine(5, "9999999", "9999999", #3/1/2023#, "E01")
-        Dim errSql = "INSERT INTO lstPR_AllErrors (tPracticeNo, tTreatingPracNo, dServIn, tErrCode, NoOfInstances, tValue) VALUES (@p0, @p0, @p1, @p2, @p3, 'Bad code')"
-        Db.Exec(Rpt, errSql, P, #3/1/2023#, "E01", 1)
-        Db.Exec(Rpt, errSql, P, #4/1/2023#, "E01", 2)
-        Db.Exec(Rpt, errSql, P, #12/31/2022#, "E01", 5)
-        Db.Exec(Rpt, errSql, "9999999", #3/1/2023#, "E02", 1)
+        Dim errSql = "INSERT INTO lstPR_AllErrors (tPracticeNo, tTreatingPracNo, dServIn, tErrCode, NoOfInstances, Value, tValue) VALUES (@p0, @p0, @p1, @p2, @p3, @p4, 'Bad code')"
+        Db.Exec(Rpt, errSql, P, #3/1/2023#, "E01", 1, 150D)
+        Db.Exec(Rpt, errSql, P, #4/1/2023#, "E01", 2, 200D)
+        Db.Exec(Rpt, errSql, P, #12/31/2022#, "E01", 5, 900D)
+        Db.Exec(Rpt, errSql, "9999999", #3/1/2023#, "E02", 1, 50D)
         Dim tarSql = "INSERT INTO lstPR_Tariff_0 (tPracticeNo, tTreatingPracNo, dServIn, tTariffCode, Des, Expr1) VALUES (@p0, @p0, @p1, @p2, 'Consult', @p3)"
         Db.Exec(Rpt, tarSql, P, #3/1/2023#, "0190", 1)
         Db.Exec(Rpt, tarSql, P, #3/2/2023#, "0110", 4)
@@ -75,6 +75,7 @@ Public Class PeerReviewTests
         Assert.AreEqual({"3", "1", "33.33%"}, {f.TextBox2.Text, f.TextBox3.Text, f.TextBox4.Text})
         Assert.AreEqual({"E01"}, GridColumn(f.DataGridView2, "tErrCode"))
         Assert.AreEqual({"3"}, GridColumn(f.DataGridView2, "NoOfInstances"))
+        Assert.AreEqual({"350.00"}, GridColumn(f.DataGridView2, "Value"))
         Assert.AreEqual({"0110", "0190"}, GridColumn(f.DataGridView3, "tTariffCode"))
         Assert.AreEqual({"4", "3"}, GridColumn(f.DataGridView3, "Expr1"))
         Assert.AreEqual("Dr Venter", f.TextBox5.Text)
@@ -164,7 +165,7 @@ Public Class PeerReviewTests
         Assert.AreEqual({"Service Dt", "Member No"}, {cell("All Claims", 1, 4), cell("All Claims", 1, 5)})
         CollectionAssert.AreEquivalent({"M1", "M2", "M3"}, {cell("All Claims", 2, 5), cell("All Claims", 3, 5), cell("All Claims", 4, 5)})
         Assert.IsNull(cell("All Claims", 5, 5))
-        Assert.AreEqual({"E01", "3"}, {cell("Error Summary", 2, 4), cell("Error Summary", 2, 5)})
+        Assert.AreEqual({"E01", "3", "350.00"}, {cell("Error Summary", 2, 4), cell("Error Summary", 2, 5), cell("Error Summary", 2, 7)})
         Assert.AreEqual({"0110", "4", "0190", "3"}, {cell("Tariff Summary", 2, 1), cell("Tariff Summary", 2, 3), cell("Tariff Summary", 3, 1), cell("Tariff Summary", 3, 3)})
         Assert.AreEqual({P, "33.33%"}, {cell("Summary", 5, 2), cell("Summary", 10, 3)})
     End Sub

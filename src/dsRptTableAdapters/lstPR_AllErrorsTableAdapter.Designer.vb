@@ -134,6 +134,7 @@ Namespace dsRptTableAdapters
             tableMapping.ColumnMappings.Add("dServIn", "dServIn")
             tableMapping.ColumnMappings.Add("tErrCode", "tErrCode")
             tableMapping.ColumnMappings.Add("Value", "Value")
+            tableMapping.ColumnMappings.Add("Amount", "Value")
             tableMapping.ColumnMappings.Add("tValue", "tValue")
             tableMapping.ColumnMappings.Add("tErrReason", "tErrReason")
             tableMapping.ColumnMappings.Add("tErrMsg", "tErrMsg")
