@@ -1,6 +1,6 @@
 ' Stand-in for Microsoft.Office.Interop.Excel. It is not Excel and does not talk to Excel: it keeps
 ' workbooks in memory and writes them as SpreadsheetML 2003 XML. Only the members LanneTia calls are
-' here (see build-gaps.md §1a). Formatting that the written file does not carry (widths, alignment,
+' here. Formatting that the written file does not carry (widths, alignment,
 ' merge, borders, colours, number formats, row heights, AutoFit) is accepted and has no effect.
 
 Imports System.Globalization
@@ -138,10 +138,6 @@ Namespace Microsoft.Office.Interop.Excel
             End Get
         End Property
 
-        Public Sub SaveAs(ByVal Filename As Object)
-            Write(CStr(Filename))
-        End Sub
-
         Public Sub Close(Optional ByVal SaveChanges As Object = Nothing, Optional ByVal Filename As Object = Nothing, Optional ByVal RouteWorkbook As Object = Nothing)
             Owner.List.Remove(Me)
         End Sub
@@ -262,17 +258,12 @@ Namespace Microsoft.Office.Interop.Excel
             _book = book
         End Sub
 
-        ''' <summary>A sheet by name (case-insensitive) or by 1-based position.</summary>
+        ''' <summary>A sheet by name (case-insensitive).</summary>
         Default Public ReadOnly Property Item(ByVal Index As Object) As Object
             Get
-                If TypeOf Index Is String Then
-                    For Each ws As Worksheet In _book.SheetList
-                        If String.Equals(ws.Name, CStr(Index), StringComparison.OrdinalIgnoreCase) Then Return ws
-                    Next
-                Else
-                    Dim i As Integer = CInt(Index)
-                    If i >= 1 AndAlso i <= _book.SheetList.Count Then Return _book.SheetList(i - 1)
-                End If
+                For Each ws As Worksheet In _book.SheetList
+                    If String.Equals(ws.Name, CStr(Index), StringComparison.OrdinalIgnoreCase) Then Return ws
+                Next
                 Throw New COMException("Invalid index.", &H8002000B)
             End Get
         End Property
@@ -431,12 +422,6 @@ Namespace Microsoft.Office.Interop.Excel
             Get
                 Dim r As Integer = Row1 + CInt(RowIndex) - 1
                 If _rows Then Return New Range(Sheet, r, Col1, r, Col2)
-                If Worksheet.IsMissing(ColumnIndex) Then
-                    ' One index counts across the range's width, then down.
-                    Dim n As Integer = CInt(RowIndex) - 1
-                    Dim w As Integer = Col2 - Col1 + 1
-                    Return New Range(Sheet, Row1 + n \ w, Col1 + n Mod w, Row1 + n \ w, Col1 + n Mod w)
-                End If
                 Dim c As Integer = Col1 + CInt(ColumnIndex) - 1
                 Return New Range(Sheet, r, c, r, c)
             End Get

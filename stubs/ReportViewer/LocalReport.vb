@@ -22,28 +22,7 @@ Namespace Microsoft.Reporting.WinForms
     Public Class SubreportProcessingEventArgs
         Inherits EventArgs
 
-        Private ReadOnly _reportPath As String
-        Private ReadOnly _dataSourceNames As IList(Of String)
         Private ReadOnly _dataSources As New ReportDataSourceCollection
-
-        Friend Sub New(ByVal reportPath As String, ByVal dataSourceNames As IList(Of String))
-            _reportPath = reportPath
-            _dataSourceNames = dataSourceNames
-        End Sub
-
-        ''' <summary>The subreport's ReportName.</summary>
-        Public ReadOnly Property ReportPath As String
-            Get
-                Return _reportPath
-            End Get
-        End Property
-
-        ''' <summary>The DataSet names of the subreport's layout.</summary>
-        Public ReadOnly Property DataSourceNames As IList(Of String)
-            Get
-                Return _dataSourceNames
-            End Get
-        End Property
 
         Public ReadOnly Property DataSources As ReportDataSourceCollection
             Get
@@ -57,19 +36,6 @@ Namespace Microsoft.Reporting.WinForms
     ''' Only a type for Render's warnings argument; Render always gives an empty array.
     ''' </summary>
     Public Class Warning
-
-        Private _message As String
-
-        Friend Sub New(ByVal message As String)
-            _message = message
-        End Sub
-
-        Public ReadOnly Property Message As String
-            Get
-                Return _message
-            End Get
-        End Property
-
     End Class
 
     ''' <summary>
@@ -155,12 +121,7 @@ Namespace Microsoft.Reporting.WinForms
 
                 Dim subLayout As XElement = LoadLayout(prefix & reportName & ".rdlc")
 
-                Dim names As New List(Of String)
-                For Each dsElement As XElement In DataSetElements(subLayout)
-                    names.Add(NameAttr(dsElement))
-                Next
-
-                Dim args As New SubreportProcessingEventArgs(reportName, names.AsReadOnly())
+                Dim args As New SubreportProcessingEventArgs
                 RaiseEvent SubreportProcessing(Me, args)
 
                 result.AddRange(BindDataSets(subLayout, args.DataSources))

@@ -95,7 +95,7 @@ Namespace Microsoft.Reporting.WinForms
                     Next
                 End If
                 grid.Location = New System.Drawing.Point(4, y)
-                grid.Size = New System.Drawing.Size(Math.Max(100, _page.ClientSize.Width - 8), grid.ColumnHeadersHeight + grid.Rows.Count * grid.RowTemplate.Height + 4)
+                grid.Size = New System.Drawing.Size(Math.Max(100, _page.ClientSize.Width - 8), grid.ColumnHeadersHeight + grid.Rows.Count * grid.RowTemplate.Height + SystemInformation.HorizontalScrollBarHeight + 4)
                 grid.Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
                 _page.Controls.Add(grid)
                 y += grid.Height + 8

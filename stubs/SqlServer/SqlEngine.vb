@@ -502,10 +502,9 @@ Public Class SqlEngine
     Private Class ProcParam
         Public Name As String
         Public TypeName As String
-        Public DefaultValue As Object
     End Class
 
-    ''' <summary>CREATE PROCEDURE name @p type [= default] [OUTPUT], ... AS [BEGIN] body [END].</summary>
+    ''' <summary>CREATE PROCEDURE name @p type [OUTPUT], ... AS [BEGIN] body [END].</summary>
     Private Function ParseProcedure(text As String, Optional ByRef body As String = Nothing) As List(Of ProcParam)
         Dim t = Tokenize(text)
         Dim i = t.FindIndex(Function(x) x.IsWord("PROCEDURE", "PROC")) + 2
@@ -520,19 +519,6 @@ Public Class SqlEngine
             If te + 1 < t.Count AndAlso t(te + 1).IsPunct("(") Then te = FindClose(t, te + 1)
             pp.TypeName = TypeText(t, i + 1, te)
             i = te + 1
-            If i < t.Count AndAlso t(i).IsPunct("=") Then
-                Dim neg = t(i + 1).IsPunct("-")
-                If neg Then i += 1
-                Dim v = t(i + 1)
-                If v.Kind = TokKind.Str Then
-                    pp.DefaultValue = v.Value
-                ElseIf v.Kind = TokKind.Num Then
-                    pp.DefaultValue = Double.Parse(v.Value, Globalization.CultureInfo.InvariantCulture) * If(neg, -1, 1)
-                Else
-                    pp.DefaultValue = DBNull.Value
-                End If
-                i += 2
-            End If
             While i < t.Count AndAlso t(i).IsWord("OUTPUT", "OUT", "READONLY")
                 i += 1
             End While
@@ -565,7 +551,7 @@ Public Class SqlEngine
         Dim bound As New Dictionary(Of String, BoundParam)(StringComparer.OrdinalIgnoreCase)
         For Each pp In declared
             Dim given As BoundParam = Nothing
-            Dim v As Object = If(pp.DefaultValue, DBNull.Value)
+            Dim v As Object = DBNull.Value
             If params.TryGetValue(pp.Name, given) Then v = given.Value
             bound(pp.Name) = New BoundParam With {.Value = ValueForType(v, pp.TypeName), .Kind = KindOfType(pp.TypeName)}
         Next

@@ -1,5 +1,5 @@
 ' Stand-in for SQL Server: one client connection speaking TDS 7.4 as far as SqlClient needs it
-' (PRELOGIN without encryption, LOGIN7, SQL batches, RPC sp_executesql and stored procedures, transactions).
+' (PRELOGIN without encryption, LOGIN7, SQL batches, RPC sp_executesql and stored procedures).
 Imports System.IO
 Imports System.Net.Sockets
 Imports System.Text
@@ -11,7 +11,6 @@ Public Class TdsSession
     Private engine As SqlEngine
     Private loginCatalog As String
     Private Const PacketSize As Integer = 4096
-    Private Shared ReadOnly CollationBytes As Byte() = {&H9, &H4, &HD0, &H0, &H34}
 
     Public Sub New(client As TcpClient, store As CatalogStore)
         Me.client = client
@@ -38,14 +37,6 @@ Public Class TdsSession
                             w.Done(If(type = &H1, &HFD, &HFE), &H2, 0, 0)
                             Send(w)
                         End Try
-                    Case &HE
-                        Dim w As New TokenWriter
-                        w.Done(&HFD, 0, 0, 0)
-                        Send(w)
-                    Case &H6
-                        Dim w As New TokenWriter
-                        w.Done(&HFD, &H20, 0, 0)
-                        Send(w)
                 End Select
             Loop
         Catch ex As IOException
@@ -264,7 +255,7 @@ Public Class TdsSession
         Dim v As Object = DBNull.Value
         Dim kind = "num"
         Select Case type
-            Case &H26, &H68, &H6D, &H6E, &H6F
+            Case &H26, &H6F
                 pos += 1
                 Dim len = msg(pos)
                 pos += 1
@@ -272,14 +263,6 @@ Public Class TdsSession
                 If len > 0 Then
                     Select Case type
                         Case &H26 : v = If(len = 1, CLng(msg(pos)), LittleEndian(msg, pos, len) << (64 - 8 * len) >> (64 - 8 * len))
-                        Case &H68 : v = If(msg(pos) <> 0, 1L, 0L)
-                        Case &H6D : v = If(len = 4, CDbl(BitConverter.ToSingle(msg, pos)), BitConverter.ToDouble(msg, pos))
-                        Case &H6E
-                            If len = 4 Then
-                                v = BitConverter.ToInt32(msg, pos) / 10000.0
-                            Else
-                                v = ((CLng(BitConverter.ToInt32(msg, pos)) << 32) Or BitConverter.ToUInt32(msg, pos + 4)) / 10000.0
-                            End If
                         Case &H6F
                             Dim d As DateTime
                             If len = 4 Then
@@ -291,7 +274,7 @@ Public Class TdsSession
                     End Select
                 End If
                 pos += len
-            Case &H6A, &H6C
+            Case &H6C
                 Dim scale = msg(pos + 2)
                 pos += 3
                 Dim len = msg(pos)
@@ -303,39 +286,16 @@ Public Class TdsSession
                     v = CDbl(d)
                 End If
                 pos += len
-            Case &H28, &H29, &H2A, &H2B
+            Case &H28
                 kind = "date"
-                Dim scale = 0
-                If type <> &H28 Then
-                    scale = msg(pos)
-                    pos += 1
-                End If
                 Dim len = msg(pos)
                 pos += 1
-                If len > 0 Then
-                    Dim timeLen = If(type = &H28, 0, If(type = &H29, len, len - 3 - If(type = &H2B, 2, 0)))
-                    Dim ticks = LittleEndian(msg, pos, timeLen) * CLng(Math.Pow(10, 7 - scale))
-                    Dim days = If(type = &H29, 0, LittleEndian(msg, pos + timeLen, 3))
-                    Dim d = If(type = &H29, New DateTime(1900, 1, 1), New DateTime(1, 1, 1).AddDays(days)).AddTicks(ticks)
-                    v = TsqlDates.Format(d)
-                End If
+                If len > 0 Then v = TsqlDates.Format(New DateTime(1, 1, 1).AddDays(LittleEndian(msg, pos, 3)))
                 pos += len
-            Case &H24
-                pos += 1
-                Dim len = msg(pos)
-                pos += 1
-                kind = "string"
-                If len = 16 Then
-                    Dim g(15) As Byte
-                    Array.Copy(msg, pos, g, 0, 16)
-                    v = New Guid(g).ToString()
-                End If
-                pos += len
-            Case &HE7, &HA7, &HEF, &HAF, &HA5, &HAD
+            Case &HE7
                 Dim max As Integer = BitConverter.ToUInt16(msg, pos)
-                pos += 2
-                Dim isText = type <> &HA5 AndAlso type <> &HAD
-                If isText Then pos += 5
+                pos += 7
+                kind = "string"
                 Dim data As Byte()
                 If max = &HFFFF Then
                     data = ReadPlp(msg, pos)
@@ -349,32 +309,7 @@ Public Class TdsSession
                         pos += len
                     End If
                 End If
-                If isText Then
-                    kind = "string"
-                    If data IsNot Nothing Then
-                        v = If(type = &HE7 OrElse type = &HEF, Encoding.Unicode.GetString(data), Encoding.GetEncoding("iso-8859-1").GetString(data))
-                    End If
-                ElseIf data IsNot Nothing Then
-                    v = data
-                End If
-            Case &H63, &H23, &H22
-                pos += 4
-                If type <> &H22 Then pos += 5
-                Dim len = BitConverter.ToInt32(msg, pos)
-                pos += 4
-                If type <> &H22 Then kind = "string"
-                If len >= 0 Then
-                    If type = &H63 Then
-                        v = Encoding.Unicode.GetString(msg, pos, len)
-                    ElseIf type = &H23 Then
-                        v = Encoding.GetEncoding("iso-8859-1").GetString(msg, pos, len)
-                    Else
-                        Dim data(len - 1) As Byte
-                        Array.Copy(msg, pos, data, 0, len)
-                        v = data
-                    End If
-                    pos += len
-                End If
+                If data IsNot Nothing Then v = Encoding.Unicode.GetString(data)
             Case Else
                 Throw New NotSupportedException("Parameter type 0x" & type.ToString("X2") & " is not supported by the stand-in.")
         End Select
