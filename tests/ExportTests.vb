@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Xml.Linq
 
 ''' <summary>Jobs 16-20: the Scheme 12 and Scheme 10 Excel exports and Errors Corrected by practice.</summary>
 <TestFixture>
@@ -23,26 +22,6 @@ Public Class ExportTests
         Dim files() As String = If(Directory.Exists(dir), Directory.GetFiles(dir), {})
         Assert.LessOrEqual(files.Length, 1)
         Return If(files.Length = 0, Nothing, ReadBook(files(0)))
-    End Function
-
-    ''' <summary>Sheet name -> cell ("B5") -> text, or the formula of a formula cell; sheets in tab order.</summary>
-    Private Function ReadBook(file As String) As Dictionary(Of String, Dictionary(Of String, String))
-        Dim ss As XNamespace = "urn:schemas-microsoft-com:office:spreadsheet"
-        Dim book As New Dictionary(Of String, Dictionary(Of String, String))
-        For Each ws As XElement In XDocument.Load(file).Root.Elements(ss + "Worksheet")
-            Dim cells As New Dictionary(Of String, String)
-            Dim r As Integer = 0
-            For Each row As XElement In ws.Descendants(ss + "Row")
-                r = If(row.Attribute(ss + "Index") Is Nothing, r + 1, CInt(row.Attribute(ss + "Index").Value))
-                Dim c As Integer = 0
-                For Each cell As XElement In row.Elements(ss + "Cell")
-                    c = If(cell.Attribute(ss + "Index") Is Nothing, c + 1, CInt(cell.Attribute(ss + "Index").Value))
-                    cells(ChrW(64 + c) & r) = If(cell.Attribute(ss + "Formula")?.Value, cell.Value)
-                Next
-            Next
-            book(ws.Attribute(ss + "Name").Value) = cells
-        Next
-        Return book
     End Function
 
     Private Sub ClearScheme12()

@@ -2,6 +2,7 @@ Imports System.Data.SqlClient
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
+Imports System.Xml.Linq
 
 ''' <summary>
 ''' Starts the SQL Server stand-in once for the whole run, on a free port with fresh databases made
@@ -125,5 +126,25 @@ Public Module Ui
     ''' <summary>The values of one column of a report grid, top to bottom.</summary>
     Public Function Column(grid As DataGridView, name As String) As List(Of String)
         Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(name).Value)).ToList()
+    End Function
+
+    ''' <summary>Sheet name -> cell ("B5") -> text, or the formula of a formula cell; sheets in tab order.</summary>
+    Public Function ReadBook(file As String) As Dictionary(Of String, Dictionary(Of String, String))
+        Dim ss As XNamespace = "urn:schemas-microsoft-com:office:spreadsheet"
+        Dim book As New Dictionary(Of String, Dictionary(Of String, String))
+        For Each ws As XElement In XDocument.Load(file).Root.Elements(ss + "Worksheet")
+            Dim cells As New Dictionary(Of String, String)
+            Dim r As Integer = 0
+            For Each row As XElement In ws.Descendants(ss + "Row")
+                r = If(row.Attribute(ss + "Index") Is Nothing, r + 1, CInt(row.Attribute(ss + "Index").Value))
+                Dim c As Integer = 0
+                For Each cell As XElement In row.Elements(ss + "Cell")
+                    c = If(cell.Attribute(ss + "Index") Is Nothing, c + 1, CInt(cell.Attribute(ss + "Index").Value))
+                    cells(ChrW(64 + c) & r) = If(cell.Attribute(ss + "Formula")?.Value, cell.Value)
+                Next
+            Next
+            book(ws.Attribute(ss + "Name").Value) = cells
+        Next
+        Return book
     End Function
 End Module

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Xml.Linq
 Imports LanneTia
 
 <TestFixture>
@@ -145,29 +144,16 @@ Public Class PeerReviewTests
         Dim f = ViewDetail(P)
         f.Button2.PerformClick()
         f.Close()
-        Dim ss As XNamespace = "urn:schemas-microsoft-com:office:spreadsheet"
-        Dim book = XDocument.Load(Directory.GetFiles(dir).Single())
-        Dim sheets = book.Root.Elements(ss + "Worksheet").ToDictionary(Function(w) w.Attribute(ss + "Name").Value)
-        Assert.AreEqual({"All Claims", "Error Summary", "Summary", "Tariff Summary"}, sheets.Keys.ToArray())
-        Dim cell = Function(sheet As String, row As Integer, col As Integer) As String
-                       Dim r = 0
-                       For Each re In sheets(sheet).Descendants(ss + "Row")
-                           r = If(re.Attribute(ss + "Index") Is Nothing, r + 1, CInt(re.Attribute(ss + "Index").Value))
-                           Dim c = 0
-                           For Each ce In re.Elements(ss + "Cell")
-                               c = If(ce.Attribute(ss + "Index") Is Nothing, c + 1, CInt(ce.Attribute(ss + "Index").Value))
-                               If r = row AndAlso c = col Then Return ce.Value
-                           Next
-                       Next
-                       Return Nothing
-                   End Function
+        Dim book = ReadBook(Directory.GetFiles(dir).Single())
+        Assert.AreEqual({"All Claims", "Error Summary", "Summary", "Tariff Summary"}, book.Keys.ToArray())
+        Dim cell = Function(sheet As String, at As String) If(book(sheet).ContainsKey(at), book(sheet)(at), Nothing)
         ' Hidden grid columns leave blank sheet columns: "Service Dt" is the fourth grid column.
-        Assert.AreEqual({"Service Dt", "Member No"}, {cell("All Claims", 1, 4), cell("All Claims", 1, 5)})
-        CollectionAssert.AreEquivalent({"M1", "M2", "M3"}, {cell("All Claims", 2, 5), cell("All Claims", 3, 5), cell("All Claims", 4, 5)})
-        Assert.IsNull(cell("All Claims", 5, 5))
-        Assert.AreEqual({"E01", "3", "350.00"}, {cell("Error Summary", 2, 4), cell("Error Summary", 2, 5), cell("Error Summary", 2, 7)})
-        Assert.AreEqual({"0110", "4", "0190", "3"}, {cell("Tariff Summary", 2, 1), cell("Tariff Summary", 2, 3), cell("Tariff Summary", 3, 1), cell("Tariff Summary", 3, 3)})
-        Assert.AreEqual({P, "33.33%"}, {cell("Summary", 5, 2), cell("Summary", 10, 3)})
+        Assert.AreEqual({"Service Dt", "Member No"}, {cell("All Claims", "D1"), cell("All Claims", "E1")})
+        CollectionAssert.AreEquivalent({"M1", "M2", "M3"}, {cell("All Claims", "E2"), cell("All Claims", "E3"), cell("All Claims", "E4")})
+        Assert.IsNull(cell("All Claims", "E5"))
+        Assert.AreEqual({"E01", "3", "350.00"}, {cell("Error Summary", "D2"), cell("Error Summary", "E2"), cell("Error Summary", "G2")})
+        Assert.AreEqual({"0110", "4", "0190", "3"}, {cell("Tariff Summary", "A2"), cell("Tariff Summary", "C2"), cell("Tariff Summary", "A3"), cell("Tariff Summary", "C3")})
+        Assert.AreEqual({P, "33.33%"}, {cell("Summary", "B5"), cell("Summary", "C10")})
     End Sub
 
     <Test>
