@@ -255,23 +255,19 @@ Public Class TdsSession
         Dim v As Object = DBNull.Value
         Dim kind = "num"
         Select Case type
-            Case &H26, &H6F
-                pos += 1
-                Dim len = msg(pos)
-                pos += 1
-                If type = &H6F Then kind = "date"
-                If len > 0 Then
-                    Select Case type
-                        Case &H26 : v = If(len = 1, CLng(msg(pos)), LittleEndian(msg, pos, len) << (64 - 8 * len) >> (64 - 8 * len))
-                        Case &H6F
-                            Dim d As DateTime
-                            If len = 4 Then
-                                d = New DateTime(1900, 1, 1).AddDays(BitConverter.ToUInt16(msg, pos)).AddMinutes(BitConverter.ToUInt16(msg, pos + 2))
-                            Else
-                                d = New DateTime(1900, 1, 1).AddDays(BitConverter.ToInt32(msg, pos)).AddMilliseconds(Math.Round(BitConverter.ToUInt32(msg, pos + 4) * 10 / 3.0))
-                            End If
-                            v = TsqlDates.Format(d)
-                    End Select
+            Case &H26
+                Dim len = msg(pos + 1)
+                pos += 2
+                If len > 0 Then v = If(len = 1, CLng(msg(pos)), LittleEndian(msg, pos, len) << (64 - 8 * len) >> (64 - 8 * len))
+                pos += len
+            Case &H6F
+                kind = "date"
+                Dim len = msg(pos + 1)
+                pos += 2
+                If len = 4 Then
+                    v = TsqlDates.Format(New DateTime(1900, 1, 1).AddDays(BitConverter.ToUInt16(msg, pos)).AddMinutes(BitConverter.ToUInt16(msg, pos + 2)))
+                ElseIf len = 8 Then
+                    v = TsqlDates.Format(New DateTime(1900, 1, 1).AddDays(BitConverter.ToInt32(msg, pos)).AddMilliseconds(Math.Round(BitConverter.ToUInt32(msg, pos + 4) * 10 / 3.0)))
                 End If
                 pos += len
             Case &H6C
