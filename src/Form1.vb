@@ -83,6 +83,9 @@ Public Class Form1
         Dim xQtr As Integer = 99
         Dim xYear As String = String.Empty
         Dim xMonth As String = String.Empty
+        ' The previous export has already handed its Excel instance to the user.
+        wapp = Nothing
+        Try
 
         ' The two CheckedChanged handlers clear each other, so at most one of these two branches
         ' runs per click.
@@ -94,17 +97,26 @@ Public Class Form1
 
 
         If CheckBox1.Checked Then
-            ' The month name is parsed against the current culture's month names. The combo items
-            ' are English names, so under a culture with other month names this throws a
-            ' FormatException.
-            Dim tmpMonth As Date = Date.ParseExact(cbMonth.SelectedItem, "MMMM", System.Globalization.CultureInfo.CurrentCulture)
+            ' The combo items are English month names, so they are parsed with the invariant
+            ' culture's month names.
+            Dim tmpMonth As Date = Date.ParseExact(cbMonth.SelectedItem, "MMMM", System.Globalization.CultureInfo.InvariantCulture)
             ' xQtr carries the month number 1 to 12 here. MakeMonthlyExport takes it as text and
             ' turns it back into a number with CInt.
             xQtr = tmpMonth.Month
             xYear = cbYear0.SelectedItem.ToString
             MakeMonthlyExport(xYear, xQtr)
         End If
-
+        Catch
+            ' Close the hidden Excel instance left by an incomplete export.
+            If wapp IsNot Nothing Then
+                wapp.DisplayAlerts = False
+                wapp.Quit()
+                ReleaseObject(wapp)
+                wapp = Nothing
+                GC.Collect()
+            End If
+            Throw
+        End Try
 
     End Sub
 
@@ -204,10 +216,9 @@ Public Class Form1
             If xTotClaimAmt = 0 Then
                 wsheet.Cells(xCtr + xStartRow + 4, xClmCtr + 1).value = "N/A"
             Else
-                ' The ratio is rounded to 2 decimals before the 0.00% format is applied, so only
-                ' whole percentages show. For example, 1234 / 5000 = 0.2468 rounds to 0.25 and
-                ' displays as 25.00%.
-                wsheet.Cells(xCtr + xStartRow + 4, xClmCtr + 1).value = Math.Round(xTotal / xTotClaimAmt, 2)
+                ' The ratio is rounded to 4 decimals so the 0.00% format shows two decimal places.
+                ' For example, 1234 / 5000 = 0.2468 displays as 24.68%.
+                wsheet.Cells(xCtr + xStartRow + 4, xClmCtr + 1).value = Math.Round(xTotal / xTotClaimAmt, 4)
             End If
             With wsheet.Range(wsheet.Cells(xCtr + xStartRow + 4, xClmCtr + 1), wsheet.Cells(xCtr + xStartRow + 4, xClmCtr + 1))
                 .NumberFormat = "0.00%"
@@ -254,9 +265,13 @@ Public Class Form1
             wsheet.Cells(xCtr + xStartRow + 3, xClmCtr + 4).value = (dv(xCtr)(6) - dv(xCtr)(5)).ToString
 
             ' Compliance as a percentage number, not an Excel percent format. For ClaimAmt 1000,
-            ' Overcharge 50 and Tariff Error 30, (1 - 80 / 1000) * 100 = 92. A zero ClaimAmt gives
-            ' no defined ratio here.
-            wsheet.Cells(xCtr + xStartRow + 3, xClmCtr + 5).value = ((1 - ((dv(xCtr)(4) + dv(xCtr)(5)) / dv(xCtr)(2))) * 100)
+            ' Overcharge 50 and Tariff Error 30, (1 - 80 / 1000) * 100 = 92. A zero ClaimAmt is
+            ' shown as N/A.
+            If dv(xCtr)(2) = 0 Then
+                wsheet.Cells(xCtr + xStartRow + 3, xClmCtr + 5).value = "N/A"
+            Else
+                wsheet.Cells(xCtr + xStartRow + 3, xClmCtr + 5).value = ((1 - ((dv(xCtr)(4) + dv(xCtr)(5)) / dv(xCtr)(2))) * 100)
+            End If
             xTotal = xTotal + dv(xCtr)(2).ToString
         Next
 
@@ -535,7 +550,7 @@ Public Class Form1
         xHeadings.Add("Compliancy")
 
 
-        xHeading0 = "Network Providers Claims - Excluded non-network providers claims during " & xMonth & " " & xYear
+        xHeading0 = "Network Providers Claims - Excluded non-network providers claims during " & xMonthName & " " & xYear
 
         MakeExcellTable2(1, 1, dv, xHeadings, xHeading0, True)
 
@@ -614,16 +629,15 @@ Public Class Form1
         daNotesCount.SelectCommand.Parameters.AddWithValue("@YY", CInt(xYear))
         daNotesCount.Fill(ds, "NotesCount")
         dv = ds.Tables("NotesCount").DefaultView
-        ' The sort applies to this view only. The header loop below reads the table's own row
-        ' order, so headers line up with the values only when the table is already in xCount
-        ' order.
+        ' The sort applies to this view only. The header loop below reads the rows in the view's
+        ' order, so headers line up with the values.
         dv.Sort = "xCount"
 
         xHeadings.Clear()
         xHeadings.Add("Number of Repeats")
         ' One header per repeat count (column 1). Non-integer headers are not possible since
         ' xCount also comes from the grouped query.
-        For Each dr In ds.Tables("NotesCount").Rows
+        For Each dr In dv.ToTable().Rows
             xHeadings.Add(dr.Item(1))
         Next
         xHeading0 = ""
@@ -847,9 +861,9 @@ Public Class Form1
 
         xHeading0 = ""
 
-        ' The four columns come from MM, MyDay, DD and Calls. Calls is summed, while the total is
-        ' written at offset 1.
-        MakeExcellTable(1, 1, dv, xHeadings, xHeading0, True, 1)
+        ' The four columns come from MM, MyDay, DD and Calls. Calls is summed and the total is
+        ' written under it.
+        MakeExcellTable(1, 1, dv, xHeadings, xHeading0, True, 3)
 
         'Label display
         RichTextBox1.Text = RichTextBox1.Text + "Creating the operational sheet and exporting notes data" & vbNewLine

@@ -35,7 +35,7 @@ Public Class ExportTests
         ' April's claim, tariff and note, and p003's claim with bErr set, are left out.
         Db.Exec(Rpt, "INSERT INTO Scheme12.ClaimRawData VALUES (1,'p001',100,3,2014,1,NULL),(2,'p001',200,3,2014,1,NULL),(3,'p002',300,3,2014,1,NULL),(4,'p002',400,4,2014,2,NULL),(5,'p003',50,3,2014,1,1)")
         Db.Exec(Rpt, "INSERT INTO Scheme12.TariffSummary VALUES ('0101',120,'Y',3,2014,1),('0190',60,'Y',3,2014,1),('0101',999,'Y',4,2014,2),('8101',30,'N',3,2014,1)")
-        Db.Exec(Rpt, "INSERT INTO [Scheme12].[Claim Summary] VALUES ('p001',3,2014,1,1000,4,50,30,70,0),('p009',3,2014,1,800,2,0,0,0,800)")
+        Db.Exec(Rpt, "INSERT INTO [Scheme12].[Claim Summary] VALUES ('p001',3,2014,1,1000,4,50,30,70,0),('p002',3,2014,1,0,1,0,0,0,0),('p009',3,2014,1,800,2,0,0,0,800)")
         Db.Exec(Rpt, "INSERT INTO Scheme12.NotesRawData VALUES (1,3,3,2014,1,'Claims'),(2,3,3,2014,1,'Claims'),(3,4,3,2014,1,'Benefits'),(4,3,4,2014,2,'Claims')")
         Db.Exec("db_iProvNet_Prod", "INSERT INTO DrperProvince VALUES ('gauteng',12)")
         Dim win = Open(Of LanneTia.Form1)(MainWindow().ts_Scheme12)
@@ -54,9 +54,10 @@ Public Class ExportTests
         Assert.AreEqual({"Total", 180, 0.3}, {u("D6"), Val(u("E6")), Val(u("E7"))})
         Assert.AreEqual({30, 0.05}, {Val(u("H5")), Val(u("H6"))})
         Assert.AreEqual({"Gauteng", "12"}, {book("Coverage")("B5"), book("Coverage")("C5")})
-        ' p009 has non-network errors and is left out; compliancy (1 - (50 + 30) / 1000) * 100.
+        ' p009 has non-network errors and is left out; compliancy (1 - (50 + 30) / 1000) * 100, and N/A for p002's zero amount.
         Dim c = book("Compliancy")
-        Assert.AreEqual({"p001", 1000, 92, "Total", 1000}, {c("A4"), Val(c("B4")), Val(c("F4")), c("A5"), Val(c("B5"))})
+        Assert.AreEqual("Network Providers Claims - Excluded non-network providers claims during March 2014", c("A1"))
+        Assert.AreEqual({"p001", 1000, 92, "p002", "N/A", "Total", 1000}, {c("A4"), Val(c("B4")), Val(c("F4")), c("A5"), c("F5"), c("A6"), Val(c("B6"))})
         Assert.AreEqual({"Total", 3}, {book("Operational")("A6"), Val(book("Operational")("C6"))})
     End Sub
 
@@ -76,7 +77,7 @@ Public Class ExportTests
         Dim u = book("Utilisation")
         CollectionAssert.AreEqual({"P001", "2", "P002", "1", "3"}, {u("A3"), u("B3"), u("A4"), u("B4"), u("B5")})
         ' Tariff 0101 summed over February and March (April left out), over the quarter's 600 claimed.
-        Assert.AreEqual({"0101", 200, 200, 0.33}, {u("D4"), Val(u("E4")), Val(u("E5")), Val(u("E6"))})
+        Assert.AreEqual({"0101", 200, 200, 0.3333}, {u("D4"), Val(u("E4")), Val(u("E5")), Val(u("E6"))})
         Assert.AreEqual({"p001", 1500, "Total"}, {book("Compliancy")("A4"), Val(book("Compliancy")("B4")), book("Compliancy")("A5")})
     End Sub
 

@@ -68,6 +68,8 @@ Namespace Microsoft.Office.Interop.Excel
 
         Public Property UserControl As Boolean
 
+        Public Property DisplayAlerts As Boolean
+
         ''' <summary>A range on the active sheet of the active (last opened) workbook.</summary>
         Public ReadOnly Property Range(ByVal Cell1 As Object, Optional ByVal Cell2 As Object = Nothing) As Range
             Get
