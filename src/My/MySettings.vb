@@ -24,7 +24,7 @@ Namespace My
                         ' Case-sensitive catalog swap, e.g. "Initial Catalog=db_priteBex_Prod"
                         ' becomes "Initial Catalog=priteBexEDI".
                         Me.Item("conEDI") = server.Replace("db_priteBex_Prod", "priteBexEDI")
-                        Me.Item("conProv") = server.Replace("DATABASESERVER", cComputerName)
+                        Me.Item("conProv") = Me.Item("conProv").ToString.Replace("DATABASESERVER", cComputerName)
                     ' Production keeps the connection strings as loaded; only the folders change.
                     Case Else ' -- Production Computers
                         My.Settings.BatchFileDir = "\\DATABASESERVER\Biblioteek\Downloads\Reports\"
@@ -51,7 +51,7 @@ Namespace My
                         Dim server As String = OriginalConnection.Replace("DATABASESERVER", "TELDERIXSERVER")
                         Me.Item("conRpt") = server
                         Me.Item("conEDI") = server.Replace("db_priteBex_Prod", "priteBexEDI")
-                        Me.Item("conProv") = server.Replace("DATABASESERVER", "TELDERIXSERVER")
+                        Me.Item("conProv") = Me.Item("conProv").ToString.Replace("DATABASESERVER", "TELDERIXSERVER")
                     Case "DALDANIA-VAIO"
                         ' Change Database name based upon development environment
                         Dim OriginalConnection As String = My.Settings.conDev
