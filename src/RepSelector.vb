@@ -62,7 +62,7 @@ Public Class RepSelector
 
         Next
 
-        wsheet.Cells(j + 3, k + 2).Range.formula = "=SUM(B3:B7)"
+        wsheet.Cells(j + 3, k + 2).formula = "=SUM(B3:B" & (j + 2) & ")"
 
     End Sub
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
@@ -145,7 +145,7 @@ Public Class RepSelector
                 wsheet.Cells(j + xStartRow + 3, fixedCol).value = dv.Item(j).Item(0).ToString
                 wsheet.Cells(j + xStartRow + 3, fixedCol + 1).value = dv.Item(j).Item(1).ToString
                 wsheet.Cells(j + xStartRow + 3, fixedCol + 2).value = dv.Item(j).Item(2).ToString
-                xAmt = xAmt + dv.Item(j).Item(1).ToString
+                xAmt = xAmt + dv.Item(j).Item(2).ToString
             Next
 
         End If
@@ -330,6 +330,11 @@ Public Class RepSelector
         ' Open or Close is needed.
         da.Fill(ds, "ClaimSummary")
 
+        xTotClaimAmt = 0
+        For Each xClaimRow As DataRow In ds.Tables("ClaimSummary").Rows
+            xTotClaimAmt = xTotClaimAmt + xClaimRow.Item("ClaimAmt")
+        Next
+
         dv = ds.Tables("ClaimSummary").DefaultView
 
         Dim xHeaders As New ArrayList()
@@ -340,8 +345,8 @@ Public Class RepSelector
         xHeading = "Total number of claims received during " & xMonth & " " & xYear
 
         ' ExportTo must run first: it creates wapp, wbook and the "Savings" sheet that the next
-        ' two tables are written onto. Passing 0 writes only the Practice column.
-        ExportTo(1, 1, dv, xHeaders, xHeading, True, 0)
+        ' two tables are written onto. Passing 1 writes the Practice and Occurances columns.
+        ExportTo(1, 1, dv, xHeaders, xHeading, True, 1)
 
         RichTextBox1.Text = RichTextBox1.Text & "Creating Utilisation sheet and exporting All claims data" & vbCrLf
         'ValidtariffReport
@@ -472,7 +477,7 @@ Public Class RepSelector
         wsheet.Name = "Operational"
 
         str = "SELECT " & _
-        "DATENAME( dw, CONVERT( date, ( Cast([DD] as varchar) + '/' + Cast([MM] as varchar) + '/'+ '2014' ), 103 ) ) As MyDay, " & _
+        "DATENAME( dw, CONVERT( date, ( Cast([DD] as varchar) + '/' + Cast([MM] as varchar) + '/'+ Cast([YY] as varchar) ), 103 ) ) As MyDay, " & _
             "[DD],Count(id) as Calls FROM [db_PriteBex_Prod].[Scheme12].[NotesRawData] " & _
             "Group by YY,mm,dd Having MM = @MM and YY = @YY"
 
