@@ -162,11 +162,13 @@ Public Class Scheme10RepSelector
 
 
             'Format the total  range.
-            With wsRangeTotal
-                .Font.Bold = True
-                .Font.Italic = True
-                .EntireColumn.HorizontalAlignment = -4108
-            End With
+            If wsRangeTotal IsNot Nothing Then
+                With wsRangeTotal
+                    .Font.Bold = True
+                    .Font.Italic = True
+                    .EntireColumn.HorizontalAlignment = -4108
+                End With
+            End If
 
 
             'Format the amount range.
@@ -177,15 +179,15 @@ Public Class Scheme10RepSelector
                     .NumberFormatLocal = "R#,##.00"
 
                     .EntireColumn.AutoFit()
-                    .EntireColumn.HorizontalAlignment = HorizontalAlignment.Right
+                    .EntireColumn.HorizontalAlignment = -4152
                 End With
             End If
 
             'Format the headers.
             With wsRangeHeader1
                 .WrapText = True
-                .Font.Color = Color.Azure
-                .Interior.Color = Color.Blue
+                .Font.Color = ColorTranslator.ToOle(Color.Azure)
+                .Interior.Color = ColorTranslator.ToOle(Color.Blue)
             End With
         Catch ex As Exception
             MsgBox("Could not create the spreadsheet." & vbCrLf & "Number of view records = " & dv.Count & " (" & xSheetName & ")" & vbCrLf & ex.Message.ToString)
@@ -204,10 +206,9 @@ Public Class Scheme10RepSelector
         Dim xYear As String = String.Empty
         Dim xQtr As String = String.Empty
         ' At most one of the two boxes is checked, so only one export runs per click.
-        If CheckBox2.Checked Then
+        If CheckBox2.Checked AndAlso cbYear.SelectedItem IsNot Nothing Then
             xQtr = cbQtr.SelectedItem
-            ' SelectedItem is Nothing if no year was picked. The Validating handlers keep the
-            ' button disabled until both boxes have a selection.
+            ' SelectedItem is Nothing if no year was picked, and then no quarterly export runs.
             xYear = cbYear.SelectedItem.ToString
             MakeQuarterlyExport(xYear, xQtr)
         End If
@@ -292,7 +293,7 @@ Public Class Scheme10RepSelector
         Dim xHeading As String
         xHeading = "Total number of claims received during " & xMonth & " " & xYear
         ' No sheet name is given, so this first sheet keeps Excel's default name.
-        ExportTo(1, 1, dv, xColHeaders, xHeading, True, 0, "")
+        ExportTo(1, 1, dv, xColHeaders, xHeading, True, ds.Tables("ClaimSummary").Columns.Count - 1, "")
 
         RichTextBox1.Text = RichTextBox1.Text & "Creating Utilisation sheet and exporting All claims data" & vbCrLf
         '==========================================================================================================================================
@@ -382,7 +383,7 @@ Public Class Scheme10RepSelector
         wsheet = wbook.ActiveSheet
         wsheet.Name = "Operational"
 
-        xSQL = "SELECT DATENAME( dw, CONVERT( date, ( Cast([DD] as varchar) + '/' + Cast([MM] as varchar) + '/'+ '2014' ), 103 ) ) As MyDay, [DD],Count(id) as Calls FROM [db_PriteBex_Prod].[Scheme12].[NotesRawData] Group by YY,mm,dd Having MM = @MM and YY = @YY"
+        xSQL = "SELECT DATENAME( dw, CONVERT( date, ( Cast([DD] as varchar) + '/' + Cast([MM] as varchar) + '/'+ Cast([YY] as varchar) ), 103 ) ) As MyDay, [DD],Count(id) as Calls FROM [db_PriteBex_Prod].[Scheme12].[NotesRawData] Group by YY,mm,dd Having MM = @MM and YY = @YY"
         Dim cmdNotesPerDay As New SqlDataAdapter(xSQL, conPMTR)
         cmdNotesPerDay.SelectCommand.Parameters.AddWithValue("@MM", CInt(xMonth))
         cmdNotesPerDay.SelectCommand.Parameters.AddWithValue("@YY", CInt(xYear))
@@ -465,6 +466,7 @@ Public Class Scheme10RepSelector
             cmdPMTR.Fill(ds, "SavingsRep")
         Catch ex As Exception
             MsgBox("Error encountered" & ex.Message.ToString & vbCrLf & vbCrLf & conPMTR.ConnectionString)
+            If ds.Tables("SavingsRep") Is Nothing Then ds.Tables.Add("SavingsRep")
             dv = ds.Tables("SavingsRep").DefaultView
         End Try
 
@@ -487,9 +489,9 @@ Public Class Scheme10RepSelector
         xHeading = "Savings Report for Quarter " & cbQtr.SelectedItem & " - " & cbYear.SelectedItem
         ' An empty result set gets no sheet; only a message is logged.
         If dv.Count > 0 Then
-            ' "B1" starts the amount format at column B, so every column from Ret_AmtClaimed's
-            ' neighbour NoOfClaimDetail to the last one is formatted as currency.
-            ExportTo(1, 1, dv, xColHeaders, xHeading, True, ds.Tables("SavingsRep").Columns.Count - 1, "Savings", "B1")
+            ' "D1" starts the amount format at column D, so every column from Ret_AmtClaimed
+            ' to the last one is formatted as currency.
+            ExportTo(1, 1, dv, xColHeaders, xHeading, True, ds.Tables("SavingsRep").Columns.Count - 1, "Savings", "D1")
         Else
             RichTextBox1.Text = RichTextBox1.Text & "No records found " & vbCrLf
         End If

@@ -100,14 +100,17 @@ Public Class ExportTests
         Dim win = Open(Of LanneTia.Scheme10RepSelector)(MainWindow().Scheme10ExportToolStripMenuItem)
         win.CheckBox1.Checked = True
         Choose(win.cbMonth, "March", win.cbYear0, "2014")
-        Dim book = Export(win.Button1)
+        Dim messages As List(Of String) = Nothing
+        Dim book = Export(win.Button1, messages)
         win.Close()
 
-        ' Only the practices of the first sheet are written; the other sheets are made empty.
+        ' Only the first sheet gets data (practice, claims, amount, totals); the other sheets are made empty.
+        CollectionAssert.IsEmpty(messages)
         CollectionAssert.AreEqual({"Operational", "Compliancy", "Coverage", "Sheet1", "Sheet2", "Sheet3"}, book.Keys)
         Dim s = book("Sheet1")
         Assert.AreEqual("Total number of claims received during 3 2014", s("A1"))
-        CollectionAssert.AreEqual({"P001", "P002"}, {s("A3"), s("A4")})
+        Assert.AreEqual({"P001", "2", 300, "P002", "1", 300}, {s("A3"), s("B3"), Val(s("C3")), s("A4"), s("B4"), Val(s("C4"))})
+        StringAssert.StartsWith("=Sum(", s("B6"))
         Assert.IsFalse(s.ContainsValue("P003"))
     End Sub
 
