@@ -44,7 +44,7 @@ Public Class frmPeerReview
         ' The start date defaults to 1 January of the current year; the end date keeps the
         ' picker's default.
         Dim buf As String = "01-Jan-" & Year(Date.Now)
-        DateTimePicker1.Value = CDate(buf)
+        DateTimePicker1.Value = Date.ParseExact(buf, "dd-MMM-yyyy", Globalization.CultureInfo.InvariantCulture)
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -195,8 +195,9 @@ Public Class frmPeerReview
                 End If
             Next
         Next
-        ' This needs the new workbook to contain sheets named "Sheet2" and "Sheet3".
-        Excel_Workbook.Worksheets("Sheet2").Activate()
+        ' The second and third sheets are added when the new workbook holds fewer sheets.
+        If Excel_Workbook.Worksheets.Count < 2 Then Excel_Workbook.Worksheets.Add(After:=Excel_Workbook.Worksheets(Excel_Workbook.Worksheets.Count))
+        Excel_Workbook.Worksheets(2).Activate()
         Excell_WorkSheet = Excel_Workbook.ActiveSheet
         Excell_WorkSheet.Name = "Error Summary"
 
@@ -220,7 +221,8 @@ Public Class frmPeerReview
             Next
         Next
 
-        Excel_Workbook.Worksheets("Sheet3").Activate()
+        If Excel_Workbook.Worksheets.Count < 3 Then Excel_Workbook.Worksheets.Add(After:=Excel_Workbook.Worksheets(Excel_Workbook.Worksheets.Count))
+        Excel_Workbook.Worksheets(3).Activate()
         Excell_WorkSheet = Excel_Workbook.ActiveSheet
         Excell_WorkSheet.Name = "Tariff Summary"
 

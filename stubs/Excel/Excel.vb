@@ -260,9 +260,16 @@ Namespace Microsoft.Office.Interop.Excel
             _book = book
         End Sub
 
-        ''' <summary>A sheet by name (case-insensitive).</summary>
+        Public ReadOnly Property Count As Integer
+            Get
+                Return _book.SheetList.Count
+            End Get
+        End Property
+
+        ''' <summary>A sheet by its 1-based number or by name (case-insensitive).</summary>
         Default Public ReadOnly Property Item(ByVal Index As Object) As Object
             Get
+                If TypeOf Index Is Integer Then Return _book.SheetList(CInt(Index) - 1)
                 For Each ws As Worksheet In _book.SheetList
                     If String.Equals(ws.Name, CStr(Index), StringComparison.OrdinalIgnoreCase) Then Return ws
                 Next
@@ -270,10 +277,10 @@ Namespace Microsoft.Office.Interop.Excel
             End Get
         End Property
 
-        ''' <summary>Inserts a new sheet before the active one and makes it active.</summary>
-        Public Function Add() As Object
+        ''' <summary>Inserts a new sheet after the given one, else before the active one, and makes it active.</summary>
+        Public Function Add(Optional ByVal After As Object = Nothing) As Object
             Dim ws As Worksheet = _book.NewSheet()
-            _book.SheetList.Insert(_book.SheetList.IndexOf(_book.Active), ws)
+            _book.SheetList.Insert(If(After Is Nothing, _book.SheetList.IndexOf(_book.Active), _book.SheetList.IndexOf(CType(After, Worksheet)) + 1), ws)
             _book.Active = ws
             Return ws
         End Function
