@@ -137,8 +137,8 @@ Public Class MyFunctions
         ' ******************************************************************
         'Headers
         xRow = 2
-        ' The column count comes from the first row, so a table with no rows throws here.
-        For x = 0 To (xTable.Rows(0).ItemArray.Length - 1)
+        ' The column count comes from the table's columns, so a table with no rows still gets its headers.
+        For x = 0 To (xTable.Columns.Count - 1)
             oSheet.Cells(xRow + 1, x + 1) = xTable.Columns(x).ColumnName
         Next
         'Detail

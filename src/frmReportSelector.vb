@@ -218,23 +218,29 @@ Public Class frmReportSelector
         Dim xErrDA As New SqlDataAdapter(xErrSQL, xCNNSTR)
         Dim xCMD As New SqlCommand(xSQL, xCNNSTR)
         xDA.Fill(xDS, "tblBase")
+        ' tblErr takes the shape of tblBase plus the detail line id, which keys it so that a
+        ' correcting line matched by several rejected lines is held once.
+        Dim xErrTable As DataTable = xDS.Tables("tblBase").Clone()
+        xErrTable.TableName = "tblErr"
+        xErrTable.PrimaryKey = New DataColumn() {xErrTable.Columns.Add("DetailID")}
+        xDS.Tables.Add(xErrTable)
         Dim xaRows As Integer = xDS.Tables("tblBase").Rows.Count
         For I = 0 To xaRows - 1
             Dim xStartDates As Date
-            ' Substring(0, 10) keeps only the date when the culture's date text is 10 characters.
+            ' .Date keeps only the date part of the update date.
             ' For example, an update of 2011/08/15 14:30 becomes 2011/08/15, plus one day is
             ' 2011/08/16, so only lines updated from the next day on count as corrections.
-            xStartDates = DateAdd(DateInterval.Day, 1, CDate(xDS.Tables("tblBase").Rows(I)("dUpdateDate").ToString.Substring(0, 10)))
+            xStartDates = DateAdd(DateInterval.Day, 1, CDate(xDS.Tables("tblBase").Rows(I)("dUpdateDate")).Date)
 
             strMemberNumber = xDS.Tables("tblBase").Rows(I)("tMemberNo")
             strPracticeNumber = xDS.Tables("tblBase").Rows(I)("tPracticeNo")
             strTariffCode = xDS.Tables("tblBase").Rows(I)("tTariffCode")
-            strStartDate = xDS.Tables("tblBase").Rows(I)("dServIn").ToString.Substring(0, 10)
+            strStartDate = CDate(xDS.Tables("tblBase").Rows(I)("dServIn")).Date
             strEndDate = xStartDates.ToString
             strDependants = xDS.Tables("tblBase").Rows(I)("tDepNo")
             ' The LEFT OUTER JOIN with tErrCode is null keeps only detail lines that have no error
             ' row at all.
-            xErrSQL = "SELECt dbo.tblClaimErr.tErrCode, dbo.tblClaimHeader.tPracticeNo, dbo.tblClaimHeader.tMemberNo, dbo.tblClaimDetail.tDepNo, dbo.tblClaimDetail.dServIn, dbo.tblClaimDetail.tTariffCode, dbo.tblClaimDetail.dUpdateDate, dbo.tblClaimDetail.tLineAmt, dbo.tblClaimHeader.FK_SchemeID FROM dbo.tblClaimHeader INNER JOIN dbo.tblClaimDetail ON dbo.tblClaimHeader.id = dbo.tblClaimDetail.FK_HeaderID LEFT OUTER JOIN dbo.tblClaimErr ON dbo.tblClaimHeader.id = dbo.tblClaimErr.FK_ClaimHeaderID AND dbo.tblClaimDetail.id = dbo.tblClaimErr.FK_CLaimDetailID WHERE dbo.tblClaimDetail.dUpdateDate >= @EndDate AND dbo.tblClaimDetail.dServIn = @StartDate " & _
+            xErrSQL = "SELECt dbo.tblClaimErr.tErrCode, dbo.tblClaimHeader.tPracticeNo, dbo.tblClaimHeader.tMemberNo, dbo.tblClaimDetail.tDepNo, dbo.tblClaimDetail.dServIn, dbo.tblClaimDetail.tTariffCode, dbo.tblClaimDetail.dUpdateDate, dbo.tblClaimDetail.tLineAmt, dbo.tblClaimHeader.FK_SchemeID, dbo.tblClaimDetail.id AS DetailID FROM dbo.tblClaimHeader INNER JOIN dbo.tblClaimDetail ON dbo.tblClaimHeader.id = dbo.tblClaimDetail.FK_HeaderID LEFT OUTER JOIN dbo.tblClaimErr ON dbo.tblClaimHeader.id = dbo.tblClaimErr.FK_ClaimHeaderID AND dbo.tblClaimDetail.id = dbo.tblClaimErr.FK_CLaimDetailID WHERE dbo.tblClaimDetail.dUpdateDate >= @EndDate AND dbo.tblClaimDetail.dServIn = @StartDate " & _
                          "And dbo.tblClaimDetail.tDepNo = @DepNo and dbo.tblClaimDetail.tTariffCode = @TariffCode" & _
                          " and dbo.tblClaimHeader.tMemberNo = @MemberNo and dbo.tblClaimHeader.tPracticeNo = @PracticeNo and (dbo.tblClaimErr.tErrCode is null)"
             xErrDA.SelectCommand.CommandText = xErrSQL
@@ -248,13 +254,12 @@ Public Class frmReportSelector
             xErrDA.SelectCommand.Parameters.AddWithValue("@TariffCode", strTariffCode)
             xErrDA.SelectCommand.Parameters.AddWithValue("@MemberNo", strMemberNumber)
             xErrDA.SelectCommand.Parameters.AddWithValue("@PracticeNo", strPracticeNumber)
-            ' Fill appends to the same tblErr table on every pass, so tblErr collects the matches
-            ' for all rejected lines.
+            ' Fill adds to the same tblErr table on every pass, so tblErr collects the matches
+            ' for all rejected lines; a line already held is refreshed, not added again.
             xErrDA.Fill(xDS, "tblErr")
 
         Next
-        ' tblErr is only created by the first Fill in the loop, so this line needs at least one
-        ' base row.
+        ' tblErr is created before the loop, so this line also works with no base rows.
         Dim xErrCount As Integer = xDS.Tables("tblErr").Rows.Count
 
 

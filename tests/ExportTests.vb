@@ -211,4 +211,27 @@ Public Class ExportTests
         Assert.AreEqual({"7", 140, 100}, {s("A4"), Val(s("D4")), Val(s("E4"))})
         Assert.AreEqual({"8", "Plus", 30, 0}, {s("A5"), s("B5"), Val(s("D5")), Val(s("E5"))})
     End Sub
+
+    <Test>
+    Public Sub ErrorsCorrectedCountsACorrectionOfTwoAlikeRejectionsOnce()
+        ClearClaims()
+        ClaimLine(1, 7, #3/3/2014#, "8101", #3/5/2014 10:00:00 AM#, 100, "105")
+        ClaimLine(2, 7, #3/3/2014#, "8101", #3/5/2014 11:00:00 AM#, 100, "105")
+        ClaimLine(3, 7, #3/3/2014#, "8101", #3/7/2014 9:00:00 AM#, 100)
+        Dim s = ErrorsCorrected(Nothing)
+
+        Assert.AreEqual({"7", 200, 100}, {s("A4"), Val(s("D4")), Val(s("E4"))})
+    End Sub
+
+    <Test>
+    Public Sub ErrorsCorrectedWithoutRejectionsExportsOnlyTheHeadings()
+        ClearClaims()
+        ClaimLine(1, 7, #3/3/2014#, "8101", #3/5/2014 10:00:00 AM#, 100, "104")
+        Dim messages As List(Of String) = Nothing
+        Dim s = ErrorsCorrected(messages)
+
+        CollectionAssert.AreEqual({"Export done"}, messages)
+        Assert.AreEqual("Option Number", s("A3"))
+        Assert.IsFalse(s.ContainsKey("A4"))
+    End Sub
 End Class
