@@ -62,13 +62,19 @@ Public Class rptClass
             xContents = rptViewerWin.ReportViewer1.LocalReport.Render("PDF", Nothing, mimeType, encoding, extension, streamids, Warnings)
             ' FileMode.Create overwrites any earlier report for the same batch.
             xFileItem = New FileStream(xPdfFile, FileMode.Create)
-            xFileItem.Write(xContents, 0, xContents.Length)
+            Try
+                xFileItem.Write(xContents, 0, xContents.Length)
+            Finally
+                xFileItem.Close()
+            End Try
 
             xContents = rptViewerWin.ReportViewer1.LocalReport.Render("EXCEL", Nothing, mimeType, encoding, extension, streamids, Warnings)
             xFileItems = New FileStream(xFile, FileMode.Create)
-            xFileItems.Write(xContents, 0, xContents.Length)
-            xFileItem.Close()
-            xFileItems.Close()
+            Try
+                xFileItems.Write(xContents, 0, xContents.Length)
+            Finally
+                xFileItems.Close()
+            End Try
             rptViewerWin.Close()
 
             ' When true, the result is appended to the shared status text and no message box is
@@ -81,7 +87,7 @@ Public Class rptClass
 
         Catch ex As System.IO.IOException
 
-            MsgBox("Error found on " & My.Settings.BatchFileDir)
+            MsgBox("Error found: " & ex.Message)
 
         Catch ex As SqlException
             Dim sb As New StringBuilder

@@ -182,6 +182,9 @@ Public Class PeerReviewTests
     Public Sub ExportBatchReportToAMissingFolderSaysSo()
         Dim dir = Path.Combine(Path.GetTempPath(), "peer-missing-" & Guid.NewGuid.ToString("N")) & "/"
         LanneTia.My.MySettings.Default.BatchFileDir = dir
-        Assert.AreEqual({"Error found on " & dir}, Ui.Answering(Sub() rptClass.ExportBatchReport("A/123-4", True)))
+        Dim messages = Ui.Answering(Sub() rptClass.ExportBatchReport("A/123-4", True))
+        Assert.AreEqual(1, messages.Count)
+        StringAssert.StartsWith("Error found: ", messages(0))
+        StringAssert.Contains(dir & "rptBatch-123.pdf", messages(0))
     End Sub
 End Class
