@@ -84,9 +84,9 @@ Public Class RepSelector
 
 
             Dim mydatetime As DateTime
-            ' "MMMM" under the current culture, so cbMonth items must be full month names in the
-            ' UI language. The result is a month number from 1 to 12.
-            mydatetime = DateTime.ParseExact(cbMonth.SelectedItem, "MMMM", System.Globalization.CultureInfo.CurrentCulture)
+            ' "MMMM" under the invariant culture, as the cbMonth items are full English month
+            ' names. The result is a month number from 1 to 12.
+            mydatetime = DateTime.ParseExact(cbMonth.SelectedItem, "MMMM", System.Globalization.CultureInfo.InvariantCulture)
             xMonthInt = mydatetime.Month
             xYear = cbYear0.SelectedItem.ToString
             MakeMonthlyExport(xYear, xMonthInt)

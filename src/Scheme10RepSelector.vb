@@ -214,9 +214,9 @@ Public Class Scheme10RepSelector
         End If
 
         If CheckBox1.Checked Then
-            ' The month names in the list are English. ParseExact with "MMMM" in the current
-            ' culture therefore needs English month names, and "March" gives 3.
-            Dim tmpDate As DateTime = DateTime.ParseExact(cbMonth.SelectedItem, "MMMM", CultureInfo.CurrentCulture)
+            ' The month names in the list are English, so ParseExact with "MMMM" reads them with the
+            ' invariant culture's month names, and "March" gives 3.
+            Dim tmpDate As DateTime = DateTime.ParseExact(cbMonth.SelectedItem, "MMMM", CultureInfo.InvariantCulture)
             xMonth = tmpDate.Month
 
             xYear = cbYear0.SelectedItem.ToString
