@@ -89,7 +89,7 @@ Public Class Form1
 
         ' The two CheckedChanged handlers clear each other, so at most one of these two branches
         ' runs per click.
-        If CheckBox2.Checked Then
+        If CheckBox2.Checked AndAlso cbYear.SelectedItem IsNot Nothing Then
             xMonth = cbQtr.SelectedItem
             xYear = cbYear.SelectedItem.ToString
             MakeQuarterlyExport(xYear, xMonth)

@@ -74,7 +74,7 @@ Public Class RepSelector
         xMonth = String.Empty
 
         ' The two check boxes exclude each other, so a click runs at most one export.
-        If CheckBox2.Checked Then
+        If CheckBox2.Checked AndAlso cbYear.SelectedItem IsNot Nothing Then
             xMonth = cbQtr.SelectedItem
             xYear = cbYear.SelectedItem.ToString
             MakeQuarterlyExport(xYear, xMonth)
