@@ -72,6 +72,9 @@ Public Class RepSelector
         Dim xYear, xMonth As String
         xYear = String.Empty
         xMonth = String.Empty
+        ' The previous export has already handed its Excel instance to the user.
+        wapp = Nothing
+        Try
 
         ' The two check boxes exclude each other, so a click runs at most one export.
         If CheckBox2.Checked AndAlso cbYear.SelectedItem IsNot Nothing Then
@@ -93,6 +96,17 @@ Public Class RepSelector
 
 
         End If
+        Catch
+            ' Close the hidden Excel instance left by an incomplete export.
+            If wapp IsNot Nothing Then
+                wapp.DisplayAlerts = False
+                wapp.Quit()
+                ReleaseObject(wapp)
+                wapp = Nothing
+                GC.Collect()
+            End If
+            Throw
+        End Try
 
     End Sub
 

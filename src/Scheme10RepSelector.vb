@@ -205,6 +205,7 @@ Public Class Scheme10RepSelector
         Dim xMonth As Integer = 99
         Dim xYear As String = String.Empty
         Dim xQtr As String = String.Empty
+        Try
         ' At most one of the two boxes is checked, so only one export runs per click.
         If CheckBox2.Checked AndAlso cbYear.SelectedItem IsNot Nothing Then
             xQtr = cbQtr.SelectedItem
@@ -222,6 +223,17 @@ Public Class Scheme10RepSelector
             xYear = cbYear0.SelectedItem.ToString
             MakeMonthlyExport(xYear, xMonth)
         End If
+        Catch
+            ' Close the hidden Excel instance left by an incomplete export.
+            If wapp IsNot Nothing Then
+                wapp.DisplayAlerts = False
+                wapp.Quit()
+                ReleaseObject(wapp)
+                wapp = Nothing
+                GC.Collect()
+            End If
+            Throw
+        End Try
 
 
         Me.Cursor = Windows.Forms.Cursors.Default
