@@ -229,7 +229,12 @@ Public Class RepSelector
             ' Compliancy is 100 minus the share of Overcharge plus Tariff Error in ClaimAmt. For
             ' example, ClaimAmt 1000, Overcharge 50 and Tariff Error 150 give (1 - 200/1000) * 100
             ' = 80.
-            wsheet.Cells(j + xStartRow + 3, fixedCol + 5).value = (1 - ((dv.Item(j).Item(4) + dv.Item(j).Item(5)) / dv.Item(j).Item(2))) * 100
+            ' A zero ClaimAmt is shown as N/A.
+            If dv.Item(j).Item(2) = 0 Then
+                wsheet.Cells(j + xStartRow + 3, fixedCol + 5).value = "N/A"
+            Else
+                wsheet.Cells(j + xStartRow + 3, fixedCol + 5).value = (1 - ((dv.Item(j).Item(4) + dv.Item(j).Item(5)) / dv.Item(j).Item(2))) * 100
+            End If
             xAmt = xAmt + dv.Item(j).Item(2).ToString
         Next
 
