@@ -98,9 +98,8 @@ Public Class Scheme10RepSelector
                     wsheet.Cells(iRw + 3, iCol + 1).value = StrConv(dv(iRw).Item(iCol).ToString, vbProperCase)
                     Dim xValue As Integer = 0
                     If Integer.TryParse(dv(iRw).Item(iCol).ToString, xValue) Then
-                        ' -4108 is Excel's xlCenter. It centres cells whose text parses as an
-                        ' Integer.
-                        wsheet.Range(wsheet.Cells(iRw + 3, iCol + 1), wsheet.Cells(iRw + 3, iCol + 1)).HorizontalAlignment = -4108
+                        ' Cells whose text parses as an Integer are centred.
+                        wsheet.Range(wsheet.Cells(iRw + 3, iCol + 1), wsheet.Cells(iRw + 3, iCol + 1)).HorizontalAlignment = Microsoft.Office.Interop.Excel.XlHAlign.xlHAlignCenter
                     End If
 
                     xLastCol = iCol + 1 '  where to put the total
@@ -166,7 +165,7 @@ Public Class Scheme10RepSelector
                 With wsRangeTotal
                     .Font.Bold = True
                     .Font.Italic = True
-                    .EntireColumn.HorizontalAlignment = -4108
+                    .EntireColumn.HorizontalAlignment = Microsoft.Office.Interop.Excel.XlHAlign.xlHAlignCenter
                 End With
             End If
 
@@ -179,7 +178,7 @@ Public Class Scheme10RepSelector
                     .NumberFormatLocal = "R#,##.00"
 
                     .EntireColumn.AutoFit()
-                    .EntireColumn.HorizontalAlignment = -4152
+                    .EntireColumn.HorizontalAlignment = Microsoft.Office.Interop.Excel.XlHAlign.xlHAlignRight
                 End With
             End If
 

@@ -14,6 +14,7 @@ Namespace Microsoft.Office.Interop.Excel
 
     Public Enum XlHAlign
         xlHAlignCenter = -4108
+        xlHAlignRight = -4152
     End Enum
 
     Public Enum XlBorderWeight
