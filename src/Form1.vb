@@ -80,9 +80,9 @@ Public Class Form1
         'Labels (rich text box display) 
         RichTextBox1.Visible = True
         RichTextBox1.Text = String.Empty
-        Dim xQtr As Integer = 99
+        Dim xMonth As Integer = 99
         Dim xYear As String = String.Empty
-        Dim xMonth As String = String.Empty
+        Dim xQtr As String = String.Empty
         ' The previous export has already handed its Excel instance to the user.
         wapp = Nothing
         Try
@@ -90,9 +90,9 @@ Public Class Form1
         ' The two CheckedChanged handlers clear each other, so at most one of these two branches
         ' runs per click.
         If CheckBox2.Checked AndAlso cbYear.SelectedItem IsNot Nothing Then
-            xMonth = cbQtr.SelectedItem
+            xQtr = cbQtr.SelectedItem
             xYear = cbYear.SelectedItem.ToString
-            MakeQuarterlyExport(xYear, xMonth)
+            MakeQuarterlyExport(xYear, xQtr)
         End If
 
 
@@ -100,11 +100,11 @@ Public Class Form1
             ' The combo items are English month names, so they are parsed with the invariant
             ' culture's month names.
             Dim tmpMonth As Date = Date.ParseExact(cbMonth.SelectedItem, "MMMM", System.Globalization.CultureInfo.InvariantCulture)
-            ' xQtr carries the month number 1 to 12 here. MakeMonthlyExport takes it as text and
+            ' xMonth carries the month number 1 to 12 here. MakeMonthlyExport takes it as text and
             ' turns it back into a number with CInt.
-            xQtr = tmpMonth.Month
+            xMonth = tmpMonth.Month
             xYear = cbYear0.SelectedItem.ToString
-            MakeMonthlyExport(xYear, xQtr)
+            MakeMonthlyExport(xYear, xMonth)
         End If
         Catch
             ' Close the hidden Excel instance left by an incomplete export.

@@ -69,18 +69,18 @@ Public Class RepSelector
         RichTextBox1.Visible = True
         RichTextBox1.Text = String.Empty
         Dim xMonthInt As Integer = 99
-        Dim xYear, xMonth As String
+        Dim xYear, xQtr As String
         xYear = String.Empty
-        xMonth = String.Empty
+        xQtr = String.Empty
         ' The previous export has already handed its Excel instance to the user.
         wapp = Nothing
         Try
 
         ' The two check boxes exclude each other, so a click runs at most one export.
         If CheckBox2.Checked AndAlso cbYear.SelectedItem IsNot Nothing Then
-            xMonth = cbQtr.SelectedItem
+            xQtr = cbQtr.SelectedItem
             xYear = cbYear.SelectedItem.ToString
-            MakeQuarterlyExport(xYear, xMonth)
+            MakeQuarterlyExport(xYear, xQtr)
         End If
 
         If CheckBox1.Checked Then
