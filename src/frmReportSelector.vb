@@ -226,17 +226,17 @@ Public Class frmReportSelector
         xDS.Tables.Add(xErrTable)
         Dim xaRows As Integer = xDS.Tables("tblBase").Rows.Count
         For I = 0 To xaRows - 1
-            Dim xStartDates As Date
+            Dim xEndDate As Date
             ' .Date keeps only the date part of the update date.
             ' For example, an update of 2011/08/15 14:30 becomes 2011/08/15, plus one day is
             ' 2011/08/16, so only lines updated from the next day on count as corrections.
-            xStartDates = DateAdd(DateInterval.Day, 1, CDate(xDS.Tables("tblBase").Rows(I)("dUpdateDate")).Date)
+            xEndDate = DateAdd(DateInterval.Day, 1, CDate(xDS.Tables("tblBase").Rows(I)("dUpdateDate")).Date)
 
             strMemberNumber = xDS.Tables("tblBase").Rows(I)("tMemberNo")
             strPracticeNumber = xDS.Tables("tblBase").Rows(I)("tPracticeNo")
             strTariffCode = xDS.Tables("tblBase").Rows(I)("tTariffCode")
             strStartDate = CDate(xDS.Tables("tblBase").Rows(I)("dServIn")).Date
-            strEndDate = xStartDates.ToString
+            strEndDate = xEndDate.ToString
             strDependants = xDS.Tables("tblBase").Rows(I)("tDepNo")
             ' The LEFT OUTER JOIN with tErrCode is null keeps only detail lines that have no error
             ' row at all.
