@@ -34,7 +34,8 @@ Public Class Scheme10RepSelector
         Dim wsRangeTotal As Microsoft.Office.Interop.Excel.Range
         Try
             ' Excel and the workbook are created only on the first call. Later calls add a sheet
-            ' to the same workbook until the caller releases wapp and sets it to Nothing.
+            ' to the same workbook when xNewSheet is True, or else write on the current sheet,
+            ' until the caller releases wapp and sets it to Nothing.
             If wapp Is Nothing Then
                 wapp = New Microsoft.Office.Interop.Excel.Application
                 wbook = wapp.Workbooks.Add
@@ -47,7 +48,7 @@ Public Class Scheme10RepSelector
                 Else
                     wsheet.Name = xSheetName
                 End If
-            Else
+            ElseIf xNewSheet Then
                 ' Sheets.Add inserts the new sheet before the active one and activates it. The
                 ' workbook tabs therefore end up in reverse order of creation.
                 wsheet = wbook.Sheets.Add()
@@ -92,25 +93,25 @@ Public Class Scheme10RepSelector
                 '  in the data table and write data to Excel
                 For iCol = 0 To xNoOfCols
 
-                    ' Data rows always start at row 3 and column 1, whatever xStartRow and
-                    ' xStartCol are. Every value goes through ToString and proper case, so "ABC"
+                    ' Data rows always start at row 3, whatever xStartRow is, and at column
+                    ' xStartCol. Every value goes through ToString and proper case, so "ABC"
                     ' is written as "Abc".
-                    wsheet.Cells(iRw + 3, iCol + 1).value = StrConv(dv(iRw).Item(iCol).ToString, vbProperCase)
+                    wsheet.Cells(iRw + 3, xStartCol + iCol).value = StrConv(dv(iRw).Item(iCol).ToString, vbProperCase)
                     Dim xValue As Integer = 0
                     If Integer.TryParse(dv(iRw).Item(iCol).ToString, xValue) Then
                         ' Cells whose text parses as an Integer are centred.
-                        wsheet.Range(wsheet.Cells(iRw + 3, iCol + 1), wsheet.Cells(iRw + 3, iCol + 1)).HorizontalAlignment = Microsoft.Office.Interop.Excel.XlHAlign.xlHAlignCenter
+                        wsheet.Range(wsheet.Cells(iRw + 3, xStartCol + iCol), wsheet.Cells(iRw + 3, xStartCol + iCol)).HorizontalAlignment = Microsoft.Office.Interop.Excel.XlHAlign.xlHAlignCenter
                     End If
 
-                    xLastCol = iCol + 1 '  where to put the total
+                    xLastCol = xStartCol + iCol '  where to put the total
 
                     ' The first data column after column 0 that holds a numeric value and is not
                     ' headed "Tariff Code" becomes the first totalled column. It is fixed once,
                     ' because the check requires it to still be 0.
                     If xLastChargeBandCol = 0 And IsNumeric(dv(iRw).Item(iCol).ToString) And iCol > 0 Then
                         ' Row 2 is the header row only because every caller passes xStartRow = 1.
-                        If wsheet.Cells(2, iCol + 1).value <> "Tariff Code" Then
-                            xLastChargeBandCol = iCol + 1
+                        If wsheet.Cells(2, xStartCol + iCol).value <> "Tariff Code" Then
+                            xLastChargeBandCol = xStartCol + iCol
 
 
                         End If
@@ -280,7 +281,7 @@ Public Class Scheme10RepSelector
 
     ''' <summary>
     ''' Builds the monthly workbook. The first sheet comes from ExportTo, and the later sheets are
-    ''' added directly.
+    ''' added directly; ExportTo then writes each table beside the last on the current sheet.
     ''' </summary>
     Private Sub MakeMonthlyExport(ByVal xYear As String, ByVal xMonth As String)
         RichTextBox1.Text = RichTextBox1.Text & "Exporting data for " & cbMonth.SelectedItem & vbCrLf
@@ -320,6 +321,11 @@ Public Class Scheme10RepSelector
         xColHeaders.Add("Tariff Code")
         xColHeaders.Add("Claimed Amount")
         xHeading = "Network allowed Tariff Codes during " & xMonth & " " & xYear
+        If dv.Count > 0 Then
+            ExportTo(1, 4, dv, xColHeaders, xHeading, False, ds.Tables("ValidTariffs").Columns.Count - 1, "")
+        Else
+            RichTextBox1.Text = RichTextBox1.Text & "No records found " & vbCrLf
+        End If
         RichTextBox1.Text = RichTextBox1.Text & "Exporting allowed tariffs" & vbCrLf
 
         xSQL = "SELECT [tTariffCode],[Claimed Amt] FROM [db_PriteBex_Prod].[Scheme12].[TariffSummary] Where [Network Tariff] = 'N' and MM = @MM and YY = @YY order by tTariffCode"
@@ -332,6 +338,11 @@ Public Class Scheme10RepSelector
         xColHeaders.Add("Tariff Code")
         xColHeaders.Add("Claimed Amount")
         xHeading = "Non-network Tariff Codes during " & xMonth & " " & xYear
+        If dv.Count > 0 Then
+            ExportTo(1, 7, dv, xColHeaders, xHeading, False, ds.Tables("InValidTariffs").Columns.Count - 1, "")
+        Else
+            RichTextBox1.Text = RichTextBox1.Text & "No records found " & vbCrLf
+        End If
 
         RichTextBox1.Text = RichTextBox1.Text & "Exporting non network tariffs" & vbCrLf
 
@@ -352,6 +363,11 @@ Public Class Scheme10RepSelector
         xColHeaders.Add("Province")
         xColHeaders.Add("Number of Providers")
         xHeading = ""
+        If dv.Count > 0 Then
+            ExportTo(1, 1, dv, xColHeaders, xHeading, False, ds.Tables("PracticePerProvince").Columns.Count - 1, "")
+        Else
+            RichTextBox1.Text = RichTextBox1.Text & "No records found " & vbCrLf
+        End If
         RichTextBox1.Text = RichTextBox1.Text & "Creating coverage sheet and exporting iProvNet stats" & vbCrLf
 
         xSQL = "SELECT [tPhAd4],[Expr1] FROM [db_iProvNet_Prod].[dbo].[DrperTown] order by Expr1 Desc"
@@ -362,6 +378,11 @@ Public Class Scheme10RepSelector
         xColHeaders.Add("Area")
         xColHeaders.Add("Number of Providers")
         xHeading = ""
+        If dv.Count > 0 Then
+            ExportTo(1, 4, dv, xColHeaders, xHeading, False, ds.Tables("DrPerProvince").Columns.Count - 1, "")
+        Else
+            RichTextBox1.Text = RichTextBox1.Text & "No records found " & vbCrLf
+        End If
 
         '==========================================================================================================================================
         'Export the monthly data - Compliancy
@@ -383,6 +404,11 @@ Public Class Scheme10RepSelector
         xColHeaders.Add("Clinically Rejected")
         xColHeaders.Add("Compliancy")
         xHeading = "Network Providers Claims - Excluded non-network providers claims during " & xMonth & " " & xYear
+        If dv.Count > 0 Then
+            ExportTo(1, 1, dv, xColHeaders, xHeading, False, ds.Tables("Compliancy").Columns.Count - 1, "")
+        Else
+            RichTextBox1.Text = RichTextBox1.Text & "No records found " & vbCrLf
+        End If
 
         RichTextBox1.Text = RichTextBox1.Text & "Creating the compliancy sheet and exporting data ..." & vbCrLf
 
@@ -405,6 +431,11 @@ Public Class Scheme10RepSelector
         xColHeaders.Add("Day")
         xColHeaders.Add("Calls Received")
         xHeading = ""
+        If dv.Count > 0 Then
+            ExportTo(1, 1, dv, xColHeaders, xHeading, False, ds.Tables("NotesPerDay").Columns.Count - 1, "")
+        Else
+            RichTextBox1.Text = RichTextBox1.Text & "No records found " & vbCrLf
+        End If
         RichTextBox1.Text = RichTextBox1.Text & "Creating the operational sheet and exporting notes data" & vbCrLf
 
         'Export the monthly data - Operational per category  Lifes stages
@@ -420,6 +451,11 @@ Public Class Scheme10RepSelector
         xColHeaders.Add("Category")
         xColHeaders.Add("Number of Calls")
         xHeading = ""
+        If dv.Count > 0 Then
+            ExportTo(1, 5, dv, xColHeaders, xHeading, False, ds.Tables("NotesPerCat").Columns.Count - 1, "")
+        Else
+            RichTextBox1.Text = RichTextBox1.Text & "No records found " & vbCrLf
+        End If
         '==========================================================================================================================================
         'Export the monthly data - Operational per Number of reascals
         xSQL = "Select MM, xCount, SUM(xCount) AS Expr1 FROM Scheme12.NotesCount GROUP BY YY,MM, xCount  Having MM = @MM and YY = @YY"
@@ -435,6 +471,11 @@ Public Class Scheme10RepSelector
             xColHeaders.Add(row(1))
         Next
         xHeading = ""
+        If dv.Count > 0 Then
+            ExportTo(1, 8, dv, xColHeaders, xHeading, False, ds.Tables("NotesCount").Columns.Count - 1, "")
+        Else
+            RichTextBox1.Text = RichTextBox1.Text & "No records found " & vbCrLf
+        End If
 
         RichTextBox1.Text = RichTextBox1.Text & "Done"
 

@@ -97,6 +97,10 @@ Public Class ExportTests
     Public Sub Scheme10MonthlyExport()
         ClearScheme12()
         Db.Exec(Rpt, "INSERT INTO Scheme12.ClaimRawData VALUES (1,'p001',100,3,2014,1,NULL),(2,'p001',200,3,2014,1,NULL),(3,'p002',300,3,2014,1,NULL),(4,'p003',400,4,2014,2,NULL)")
+        Db.Exec(Rpt, "INSERT INTO Scheme12.TariffSummary VALUES ('0101',120,'Y',3,2014,1)")
+        Db.Exec(Rpt, "INSERT INTO [Scheme12].[Claim Summary] VALUES ('p001',3,2014,1,1000,4,50,30,70,0)")
+        Db.Exec(Rpt, "INSERT INTO Scheme12.NotesRawData VALUES (1,3,3,2014,1,'Claims')")
+        Db.Exec("db_iProvNet_Prod", "INSERT INTO DrperProvince VALUES ('gauteng',12)")
         Dim win = Open(Of LanneTia.Scheme10RepSelector)(MainWindow().Scheme10ExportToolStripMenuItem)
         win.CheckBox1.Checked = True
         Choose(win.cbMonth, "March", win.cbYear0, "2014")
@@ -104,7 +108,7 @@ Public Class ExportTests
         Dim book = Export(win.Button1, messages)
         win.Close()
 
-        ' Only the first sheet gets data (practice, claims, amount, totals); the other sheets are made empty.
+        ' The month's tables with rows are written beside each other; the empty ones are only logged.
         CollectionAssert.IsEmpty(messages)
         CollectionAssert.AreEqual({"Operational", "Compliancy", "Coverage", "Sheet1", "Sheet2", "Sheet3"}, book.Keys)
         Dim s = book("Sheet1")
@@ -112,6 +116,10 @@ Public Class ExportTests
         Assert.AreEqual({"P001", "2", 300, "P002", "1", 300}, {s("A3"), s("B3"), Val(s("C3")), s("A4"), s("B4"), Val(s("C4"))})
         StringAssert.StartsWith("=Sum(", s("B6"))
         Assert.IsFalse(s.ContainsValue("P003"))
+        Assert.AreEqual({"0101", 120}, {s("D3"), Val(s("E3"))})
+        Assert.AreEqual({"Gauteng", "12"}, {book("Coverage")("A3"), book("Coverage")("B3")})
+        Assert.AreEqual({"P001", 1000}, {book("Compliancy")("A3"), Val(book("Compliancy")("C3"))})
+        Assert.AreEqual({"3", "1", "Claims", "1"}, {book("Operational")("B3"), book("Operational")("C3"), book("Operational")("E3"), book("Operational")("F3")})
     End Sub
 
     Private Sub ClearWarehouse()
